@@ -1,0 +1,64 @@
+Partial Class hibetsu_syukei
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_shisyutsu14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_syushi As System.Windows.Forms.Label
+    Friend WithEvents Label_syunyu As System.Windows.Forms.Label
+    Friend WithEvents Label_shisyutsu As System.Windows.Forms.Label
+    Friend WithEvents Label_goukei As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_syukei As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_graph As System.Windows.Forms.Label
+    Friend WithEvents VScrollBar_syukei As System.Windows.Forms.VScrollBar
+    Friend WithEvents Label_taisyoukensu1 As System.Windows.Forms.Label
+    Friend WithEvents Label_daibangou As System.Windows.Forms.Label
+    Friend WithEvents Label_kisyukubun As System.Windows.Forms.Label
+    Friend WithEvents Button_tsukibetsu_syukei As System.Windows.Forms.Button
+    Friend WithEvents Label_msg As System.Windows.Forms.Label
+    Friend WithEvents Label_graph_max As System.Windows.Forms.Label
+    Friend WithEvents TextBox_daibangou As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushikubun As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyukubun As System.Windows.Forms.TextBox
+    Friend WithEvents Label_taisyoukensu2 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class kisyu_touroku
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_kisyu_bikou4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bikou5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bikou6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bikou7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bikou8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bikou9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bikou10 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox_haibi10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer_image As System.Windows.Forms.Timer
+    Friend WithEvents Button_sakujyo As System.Windows.Forms.Button
+    Friend WithEvents Label_bangou As System.Windows.Forms.Label
+    Friend WithEvents TextBox_kisyu_meisyou2 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_shita As System.Windows.Forms.Button
+    Friend WithEvents Button_ue As System.Windows.Forms.Button
+    Friend WithEvents TextBox_kisyu_bangou20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_bangou11 As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox_haibi20 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi19 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi18 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi15 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi11 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox_kisyu_meisyou12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_meisyou20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_meisyou19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_meisyou18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_meisyou17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_meisyou16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_meisyou15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu_meisyou14 As System.Windows.Forms.TextBox
+End Class

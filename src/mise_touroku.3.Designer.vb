@@ -1,0 +1,55 @@
+Partial Class mise_touroku
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox_haibi7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Timer_image As System.Windows.Forms.Timer
+    Friend WithEvents Button_sakujyo As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_haibi20 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi19 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi18 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi15 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi11 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox_mise_bangou20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bangou11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_meisyou11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise_bikou11 As System.Windows.Forms.TextBox
+    Friend WithEvents Button_ue As System.Windows.Forms.Button
+    Friend WithEvents Button_shita As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class syushi_nyuryoku
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox_kisyu9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_syushikensu2 As System.Windows.Forms.Label
+    Friend WithEvents Timer_image As System.Windows.Forms.Timer
+    Friend WithEvents PictureBox_haibi1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi8 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi7 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi6 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi10 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi9 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi20 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi19 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi18 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi17 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi16 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi15 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi14 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi13 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi12 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox_haibi11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_fun As System.Windows.Forms.Label
+    Friend WithEvents TextBox_kashidama20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama19 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kashidama3 As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class syushi_nyuryoku
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label_hiduke As Label
+    Friend WithEvents Label_daibangou As Label
+    Friend WithEvents Label_kisyu As Label
+    Friend WithEvents Label_mise As Label
+    Friend WithEvents Label_shisyutsu As Label
+    Friend WithEvents Label_syunyu As Label
+    Friend WithEvents Label_syushi As Label
+    Friend WithEvents Label_kisyukubun As Label
+    Friend WithEvents VScrollBar_kensu As VScrollBar
+    Friend WithEvents Label_syushikubun As Label
+    Friend WithEvents Label_msg As Label
+    Friend WithEvents TextBox_hiduke1 As TextBox
+    Friend WithEvents TextBox_daibangou1 As TextBox
+    Friend WithEvents TextBox_shisyutsu1 As TextBox
+    Friend WithEvents TextBox_syunyu1 As TextBox
+    Friend WithEvents Label_jikan As Label
+    Friend WithEvents TextBox_kadoujikan_jikan1 As TextBox
+    Friend WithEvents TextBox_kadoujikan_fun1 As TextBox
+    Friend WithEvents Label_bikou As Label
+    Friend WithEvents TextBox_bikou1 As TextBox
+    Friend WithEvents TextBox_hiduke2 As TextBox
+    Friend WithEvents TextBox_daibangou2 As TextBox
+    Friend WithEvents TextBox_syushi1 As TextBox
+    Friend WithEvents TextBox_syushi2 As TextBox
+    Friend WithEvents TextBox_bikou2 As TextBox
+    Friend WithEvents TextBox_kadoujikan_fun2 As TextBox
+    Friend WithEvents TextBox_kadoujikan_jikan2 As TextBox
+    Friend WithEvents TextBox_syunyu2 As TextBox
+    Friend WithEvents TextBox_shisyutsu2 As TextBox
+    Friend WithEvents TextBox_syunyu3 As TextBox
+    Friend WithEvents TextBox_shisyutsu3 As TextBox
+    Friend WithEvents TextBox_daibangou3 As TextBox
+    Friend WithEvents TextBox_hiduke3 As TextBox
+    Friend WithEvents TextBox_syunyu4 As TextBox
+    Friend WithEvents TextBox_shisyutsu4 As TextBox
+    Friend WithEvents TextBox_daibangou4 As TextBox
+    Friend WithEvents TextBox_hiduke4 As TextBox
+    Friend WithEvents TextBox_syunyu5 As TextBox
+    Friend WithEvents TextBox_shisyutsu5 As TextBox
+    Friend WithEvents TextBox_daibangou5 As TextBox
+    Friend WithEvents TextBox_hiduke5 As TextBox
+    Friend WithEvents TextBox_syunyu9 As TextBox
+    Friend WithEvents TextBox_shisyutsu9 As TextBox
+    Friend WithEvents TextBox_daibangou9 As TextBox
+    Friend WithEvents TextBox_hiduke9 As TextBox
+    Friend WithEvents TextBox_syunyu8 As TextBox
+End Class

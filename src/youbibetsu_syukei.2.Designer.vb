@@ -1,0 +1,57 @@
+Partial Class youbibetsu_syukei
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label_kingakukansan As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_genkinkansan As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox_end_hiduke As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_start_hiduke As System.Windows.Forms.TextBox
+    Friend WithEvents Label_syuryou_hiduke As System.Windows.Forms.Label
+    Friend WithEvents Label_kaishi_hiduke As System.Windows.Forms.Label
+    Friend WithEvents TextBox_kashidama As System.Windows.Forms.TextBox
+    Friend WithEvents Label_kashidama As System.Windows.Forms.Label
+    Friend WithEvents Label_fun As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip_hibetsu_syukei As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents Button_syukei As System.Windows.Forms.Button
+    Friend WithEvents Label_taisyoukensu2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_kisyukubun As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kisyu As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_mise As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushikubun As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_daibangou As System.Windows.Forms.TextBox
+    Friend WithEvents Label_graph_max As System.Windows.Forms.Label
+    Friend WithEvents Label_msg As System.Windows.Forms.Label
+    Friend WithEvents Label_kisyukubun As System.Windows.Forms.Label
+    Friend WithEvents Label_daibangou As System.Windows.Forms.Label
+    Friend WithEvents Label_taisyoukensu1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_syukei As System.Windows.Forms.PictureBox
+    Friend WithEvents Label_graph As System.Windows.Forms.Label
+    Friend WithEvents Label_goukei As System.Windows.Forms.Label
+    Friend WithEvents TextBox_warisu_goukei As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_warisu7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_warisu6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_warisu5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_warisu4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_warisu3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_warisu2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_warisu1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_warisu As System.Windows.Forms.Label
+    Friend WithEvents TextBox_jikyu_goukei As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_jikyu7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_jikyu6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_jikyu5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_jikyu4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_jikyu3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_jikyu2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_jikyu1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label_jikyu As System.Windows.Forms.Label
+    Friend WithEvents TextBox_kadoujikan_fun_goukei As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kadoujikan_jikan_goukei As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syushi_goukei As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_syunyu_goukei As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_shisyutsu_goukei As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kadoujikan_fun7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kadoujikan_fun6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kadoujikan_fun5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kadoujikan_fun4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_kadoujikan_fun3 As System.Windows.Forms.TextBox
+End Class
