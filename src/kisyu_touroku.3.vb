@@ -174,6 +174,47 @@ Partial Public Class kisyu_touroku
         line_y = 10
     End Sub
 
+
+    Private Sub TextBox_kisyu_bangou11_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou11.Enter
+        line_y = 11
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou12_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou12.Enter
+        line_y = 12
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou13_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou13.Enter
+        line_y = 13
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou14_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou14.Enter
+        line_y = 14
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou15_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou15.Enter
+        line_y = 15
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou16_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou16.Enter
+        line_y = 16
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou17_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou17.Enter
+        line_y = 17
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou18_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou18.Enter
+        line_y = 18
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou19_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou19.Enter
+        line_y = 19
+    End Sub
+
+    Private Sub TextBox_kisyu_bangou20_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu_bangou20.Enter
+        line_y = 20
+    End Sub
+
     ''' <summary>
     ''' Reads line_y rather than the sender, so it depends on the row's own Enter handler having
     ''' already set line_y.
