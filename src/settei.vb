@@ -154,7 +154,7 @@ Public Class settei
                         buf(i) = buf(i) & .table_kisyu(Val(.table_syushi(i, 9)), 2) & kugiri
                         ' The machine's kind number is in column 55 of table_kisyu, and adding 20
                         ' maps it to its slot. Kind 2 reads slot 22.
-                        buf(i) = buf(i) & .table_control(.table_kisyu(Val(.table_syushi(i, 9)), 55) + 20) & kugiri
+                        buf(i) = buf(i) & .table_control(Val(.table_kisyu(Val(.table_syushi(i, 9)), 55)) + 20) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 10) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 19) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 17) & kugiri
