@@ -555,6 +555,9 @@ Partial Public Class syushi_ichiran
             '台番号設定
             .daibangou_set() : .table_daibangou2(0) = "全件"
 
+            '貸玉設定
+            .kashidama_set()
+
             '初期設定　開始日付
             start_nen = .syushi_ichiran_start_nen
             start_tsuki = .syushi_ichiran_start_tsuki

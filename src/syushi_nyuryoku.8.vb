@@ -702,7 +702,7 @@ Partial Public Class syushi_nyuryoku
         Next
         kashidama_kensu = 0
         en_flg = 1
-        For i As Integer = 1 To syushi_kensu
+        For i As Integer = 1 To syushi_kensu_max
             If Val(table_syushi(i, 2)) <> 0 Then
             ElseIf table_syushi(i, 19) = "" Then
             ElseIf table_syushi(i, 19) = 0 Then
