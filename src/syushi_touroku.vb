@@ -125,7 +125,7 @@ Public Class syushi_touroku
             ' Income or expense labels sit at table_control offset 10 onward; machine type labels
             ' use offset 20.
             TextBox_syushikubun.Text = .table_control(Val(.table_syushi(clm, 7)) + 10)
-            TextBox_mise.Text = .table_mise(.table_syushi(clm, 8), 2)
+            TextBox_mise.Text = .table_mise(Val(.table_syushi(clm, 8)), 2)
 
             TextBox_kisyu.Text = .table_kisyu(Val(.table_syushi(clm, 9)), 2)
             val_ = Val(.table_kisyu(Val(.table_syushi(clm, 9)), 55))
