@@ -321,6 +321,8 @@ Partial Public Class syushi_syukei
 
     ' 貸玉数処理をするためのサブルーチンです。
     Private Sub kashidama_show()
+        ' 貸玉の一覧を今の収支データから作り直してから表示する。
+        syushi_nyuryoku.kashidama_set()
         Dim syukei_kashidama_form As New syushi_syukei_kashidama
 
         ' このフォームを親として指定して表示する。
