@@ -120,6 +120,8 @@ Partial Public Class youbibetsu_syukei
             '台番号表示用配列
             .daibangou_set()
             .table_daibangou2(0) = "全件"
+            '貸玉表示用配列
+            .kashidama_set()
 
             '日付
             Me.start_nen = .youbibetsu_syukei_start_nen
