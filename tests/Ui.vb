@@ -36,6 +36,8 @@ Friend Module Ui
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
             ready.WaitOne()
+            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Finish(t)
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Finish(t)
         End If
         Dim err As Exception = Nothing
         invoker.Invoke(New MethodInvoker(Sub()
@@ -48,6 +50,22 @@ Friend Module Ui
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
     End Sub
 
+    ''' <summary>Closes the forms and ends the UI thread's loop, so no abort meets it mid-paint.</summary>
+    Private Sub Finish(t As Thread)
+        If Not t.IsAlive Then Return
+        invoker.Invoke(New MethodInvoker(Sub()
+                                             DisposeForms()
+                                             System.Windows.Forms.Application.ExitThread()
+                                         End Sub))
+        t.Join(5000)
+    End Sub
+
+    Private Sub DisposeForms()
+        For Each p In GetType(MyProject.MyForms).GetProperties()
+            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Forms, Nothing)
+        Next
+    End Sub
+
     ''' <summary>Throws away every form, puts back the shipped data files and opens 収支入力.</summary>
     Public Sub Start()
         Dim pristine = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "pristine")
@@ -56,9 +74,7 @@ Friend Module Ui
         Next
         Dim csv = Path.Combine(DataDirectory, "収支.csv")
         If File.Exists(csv) Then File.Delete(csv)
-        For Each p In GetType(MyProject.MyForms).GetProperties()
-            If GetType(Form).IsAssignableFrom(p.PropertyType) Then p.SetValue(Forms, Nothing)
-        Next
+        DisposeForms()
         Forms.syushi_nyuryoku.Show()
         System.Windows.Forms.Application.DoEvents()
     End Sub
