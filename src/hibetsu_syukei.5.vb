@@ -376,6 +376,7 @@ Partial Public Class hibetsu_syukei
         Dim row_pointer As Integer
         Dim sw_exist As Integer
         Dim first_time As Integer
+        Dim kijun_hiduke As Integer
         Dim kensu As Integer
         Dim syushi_NTH_tsukibetsu_syukei_cnt As Integer
 
@@ -403,6 +404,9 @@ Partial Public Class hibetsu_syukei
             For syushi_syukei_tsukibetsu_cnt = 1 To .syushi_kensu_max
                 '削除フラグのチェック
                 If Val(.table_syushi(syushi_syukei_tsukibetsu_cnt, 2)) = 0 Then
+                    '日付で分岐
+                    kijun_hiduke = CInt(Val(.table_syushi(syushi_syukei_tsukibetsu_cnt, 3)) * 10000 + Val(.table_syushi(syushi_syukei_tsukibetsu_cnt, 4)) * 100 + Val(.table_syushi(syushi_syukei_tsukibetsu_cnt, 5)))
+                    If kijun_hiduke >= hiduke_start And kijun_hiduke <= hiduke_end Then
                     '抽出条件に合っているかどうか
                     If syushikubun_bangou = 0 Or Val(.table_syushi(syushi_syukei_tsukibetsu_cnt, 7)) = syushikubun_bangou Then
                         ' In each filter, 0 means "any value".
@@ -462,6 +466,7 @@ Partial Public Class hibetsu_syukei
                                 End If
                             End If
                         End If
+                    End If
                     End If
                 End If
             Next
@@ -883,7 +888,7 @@ Partial Public Class hibetsu_syukei
     Private Sub Button_tsukibetsu_syukei_Click(sender As Object, e As EventArgs) Handles Button_tsukibetsu_syukei.Click
         Dim all_zero_sw As Integer
 
-        Call hiduke_set()
+        Call syukei_check(all_zero_sw)
 
         If all_zero_sw = 0 Then
             VScrollBar_syukei.Value = 0
