@@ -260,6 +260,8 @@ Partial Public Class hibetsu_syukei
         With syushi_nyuryoku
             Call .daibangou_set()
             .table_daibangou2(0) = "全件"
+            '貸玉表示用配列
+            Call .kashidama_set()
 
             'テーブルの内容を画面に表示
             start_nen = .hibetsu_syukei_start_nen

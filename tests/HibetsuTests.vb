@@ -37,13 +37,12 @@ Public Class HibetsuTests
         Rec(3, "2026-12-05", 1, 1, "7", 1, 0, 8000, 0)
         Rec(4, "2026-12-10", 1, 1, "7", 2, 0, 3000, 10000)
         Rec(5, "2026-12-10", 1, 2, "7", 0, 5, 2000, 3000)
-        Lists()
+        Counted()
     End Sub
 
-    ''' <summary>Counts the records and rebuilds the 貸玉 list, as 収支入力 does when it loads.</summary>
-    Private Shared Sub Lists()
+    ''' <summary>Counts the complete records, as 収支入力 does after each row.</summary>
+    Private Shared Sub Counted()
         Ui.Forms.syushi_nyuryoku.syushi_kensu_set()
-        Ui.Forms.syushi_nyuryoku.kashidama_set()
     End Sub
 
     Private Shared Sub Raise(c As Control, name As String)
@@ -215,7 +214,7 @@ Public Class HibetsuTests
                    Rec(3, "2026-03-01", 1, 2, "9", 0, 0, 1000, 0, "1.000")
                    Rec(4, "2026-03-01", 1, 1, "7", 0, 0, 99999, 0)
                    Ui.Forms.syushi_nyuryoku.table_syushi(4, 2) = "1"
-                   Lists()
+                   Counted()
                    Dim f = Opened("2026-03-01", "2026-03-01")
                    Dim totals = Function() As String
                                     f.Button_hibetsu_syukei.PerformClick()
