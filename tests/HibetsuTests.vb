@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports pachinko.My
 
 ''' <summary>
@@ -45,40 +44,20 @@ Public Class HibetsuTests
         Ui.Forms.syushi_nyuryoku.syushi_kensu_set()
     End Sub
 
-    Private Shared Sub Raise(c As Control, name As String)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs act on the next modal form of type T once it is shown.</summary>
-    Private Shared Sub OnModal(Of T As Form)(act As Action(Of T))
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In System.Windows.Forms.Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           act(CType(f, T))
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
     ''' <summary>Scrolls the next pick-list of type T to its top and picks the row showing text.</summary>
     Private Shared Sub PickText(Of T As Form)(text As String)
-        OnModal(Of T)(Sub(f)
-                          Dim bar = f.Controls.Find("VScrollBar_kensu", True)
-                          If bar.Length > 0 Then CType(bar(0), ScrollBar).Value = 0
-                          Dim c = f.Controls.Cast(Of Control).First(Function(x) TypeOf x Is TextBox AndAlso x.Text = text)
-                          Raise(c, "OnEnter")
-                          Raise(c, "OnClick")
-                      End Sub)
+        Ui.WhenShown(Of T)(Sub(f)
+                               Dim bar = f.Controls.Find("VScrollBar_kensu", True)
+                               If bar.Length > 0 Then CType(bar(0), ScrollBar).Value = 0
+                               Dim c = f.Controls.Cast(Of Control).First(Function(x) TypeOf x Is TextBox AndAlso x.Text = text)
+                               Ui.Raise(c, "OnEnter")
+                               Ui.Raise(c, "OnClick")
+                           End Sub)
     End Sub
 
     ''' <summary>Opens a filter box's pick-list or calendar as a double-click does.</summary>
     Private Shared Sub Open(box As TextBox)
-        Raise(box, "OnDoubleClick")
+        Ui.Raise(box, "OnDoubleClick")
     End Sub
 
     Private Shared Function Column(f As hibetsu_syukei, name As String) As String()
@@ -129,13 +108,13 @@ Public Class HibetsuTests
                    Assert.Equal("4,000", f.TextBox_syushi_goukei.Text)
 
                    ' The end date two months back, before the start date.
-                   OnModal(Of hibetsu_syukei_end_hiduke)(Sub(c)
-                                                            c.Button_sengetsu.PerformClick()
-                                                            c.Button_sengetsu.PerformClick()
-                                                            Dim one = c.Controls.Cast(Of Control).First(Function(x) x.Name.StartsWith("TextBox_hiduke_hi") AndAlso x.Text = "1")
-                                                            Raise(one, "OnEnter")
-                                                            Raise(one, "OnClick")
-                                                        End Sub)
+                   Ui.WhenShown(Of hibetsu_syukei_end_hiduke)(Sub(c)
+                                                                 c.Button_sengetsu.PerformClick()
+                                                                 c.Button_sengetsu.PerformClick()
+                                                                 Dim one = c.Controls.Cast(Of Control).First(Function(x) x.Name.StartsWith("TextBox_hiduke_hi") AndAlso x.Text = "1")
+                                                                 Ui.Raise(one, "OnEnter")
+                                                                 Ui.Raise(one, "OnClick")
+                                                             End Sub)
                    Open(f.TextBox_end_hiduke)
                    Assert.StartsWith("2026-10-01", f.TextBox_end_hiduke.Text)
                    For Each b In {f.Button_hibetsu_syukei, f.Button_tsukibetsu_syukei}

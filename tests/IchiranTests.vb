@@ -36,46 +36,21 @@ Public Class IchiranTests
         Return Ui.Forms.syushi_ichiran
     End Function
 
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
-    ''' <summary>The Enter key in a box, as the user presses it.</summary>
-    Private Shared Sub PressEnter(box As TextBox)
-        Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
-    End Sub
-
     ''' <summary>A click on a row of a pick-list or calendar: the row gets focus, then the click.</summary>
     Private Shared Sub Pick(row As TextBox)
-        Raise(row, "OnEnter", EventArgs.Empty)
-        Raise(row, "OnClick", EventArgs.Empty)
-    End Sub
-
-    ''' <summary>Runs the action on the next shown modal form of type T.</summary>
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of T))
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           act(DirectCast(f, T))
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
+        Ui.Raise(row, "OnEnter", EventArgs.Empty)
+        Ui.Raise(row, "OnClick", EventArgs.Empty)
     End Sub
 
     ''' <summary>Opens the pick-list behind the box with Enter and clicks the given row in it.</summary>
     Private Shared Sub Choose(Of T As Form)(box As TextBox, row As Func(Of T, TextBox), Optional look As Action(Of T) = Nothing)
-        WhenShown(Of T)(Sub(p)
-                            If look IsNot Nothing Then look(p)
-                            Pick(row(p))
-                            ' A blank row keeps the list open; close it so a failing test does not hang.
-                            If p.Visible Then p.Close()
-                        End Sub)
-        PressEnter(box)
+        Ui.WhenShown(Of T)(Sub(p)
+                               If look IsNot Nothing Then look(p)
+                               Pick(row(p))
+                               ' A blank row keeps the list open; close it so a failing test does not hang.
+                               If p.Visible Then p.Close()
+                           End Sub)
+        Ui.PressEnter(box)
     End Sub
 
     ''' <summary>The 番号 column of the shown rows, e.g. "1,2,3,4".</summary>
@@ -105,9 +80,9 @@ Public Class IchiranTests
         Ui.Run(Sub()
                    Dim f = StartWithRecords()
                    Ui.Answer(Of syushi_ichiran_start_hiduke)("Button_saisyou")
-                   PressEnter(f.TextBox_start_hiduke)
+                   Ui.PressEnter(f.TextBox_start_hiduke)
                    Ui.Answer(Of syushi_ichiran_end_hiduke)("Button_saidai")
-                   PressEnter(f.TextBox_end_hiduke)
+                   Ui.PressEnter(f.TextBox_end_hiduke)
                    Assert.StartsWith("2025-03-01", f.TextBox_start_hiduke.Text)
                    Assert.StartsWith("2025-03-05", f.TextBox_end_hiduke.Text)
 
@@ -202,9 +177,9 @@ Public Class IchiranTests
         Ui.Run(Sub()
                    Dim f = StartWithRecords()
                    Ui.Answer(Of syushi_ichiran_start_hiduke)("Button_saisyou")
-                   PressEnter(f.TextBox_start_hiduke)
+                   Ui.PressEnter(f.TextBox_start_hiduke)
                    Ui.Answer(Of syushi_ichiran_end_hiduke)("Button_saidai")
-                   PressEnter(f.TextBox_end_hiduke)
+                   Ui.PressEnter(f.TextBox_end_hiduke)
                    f.Button_syushi.PerformClick()
 
                    ' Start 2025-03-10 after end 2025-03-05.

@@ -1,12 +1,9 @@
 Imports System.Linq
-Imports System.Reflection
 
 ''' <summary>
 ''' J2: entering plays on the grid of 収支入力 through its boxes and pick-lists.
 ''' </summary>
 Public Class InputTests
-    Private Shared ReadOnly Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-
     Private Shared ReadOnly Property Main As pachinko.syushi_nyuryoku
         Get
             Return Ui.Forms.syushi_nyuryoku
@@ -18,52 +15,6 @@ Public Class InputTests
         box.Select()
     End Sub
 
-    ''' <summary>Moves into the box and types the text over what it holds.</summary>
-    Private Shared Sub Type(box As TextBox, text As String)
-        Go(box)
-        box.Text = text
-    End Sub
-
-    ''' <summary>Presses Enter in the box (its KeyPress handlers run).</summary>
-    Private Shared Sub PressEnter(box As Control)
-        GetType(Control).GetMethod("OnKeyPress", Hidden).Invoke(box, {New KeyPressEventArgs(ControlChars.Cr)})
-    End Sub
-
-    ''' <summary>Moves to the box and clicks it.</summary>
-    Private Shared Sub Click(box As Control)
-        box.Select()
-        GetType(Control).GetMethod("OnClick", Hidden).Invoke(box, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>
-    ''' Once the modal form T shows, does act on it. If act fails or leaves the form open, the
-    ''' form is closed (at once or after two seconds) so the test fails instead of waiting for ever.
-    ''' </summary>
-    Private Shared Sub WhenShown(Of T As Form)(act As Action(Of Form))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           Dim guard As New Timer With {.Interval = 2000}
-                                           AddHandler guard.Tick, Sub()
-                                                                      guard.Dispose()
-                                                                      If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                                                                  End Sub
-                                           guard.Start()
-                                           Try
-                                               act(f)
-                                           Catch
-                                               f.Close()
-                                           End Try
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
     ''' <summary>
     ''' Opens the pick-list of a grid box with Enter and clicks the entry showing the text; with
     ''' fromTop the list's scroll bar is first moved to the top, as a list opens at the row's
@@ -71,11 +22,11 @@ Public Class InputTests
     ''' </summary>
     Private Shared Sub Pick(Of T As Form)(cell As TextBox, text As String, Optional fromTop As Boolean = False)
         Go(cell)
-        WhenShown(Of T)(Sub(f)
-                            If fromTop Then CType(f.Controls.Find("VScrollBar_kensu", True)(0), VScrollBar).Value = 0
-                            Click(Shown(f, text))
-                        End Sub)
-        PressEnter(cell)
+        Ui.WhenShown(Of T)(Sub(f)
+                               If fromTop Then CType(f.Controls.Find("VScrollBar_kensu", True)(0), VScrollBar).Value = 0
+                               Ui.ClickBox(Shown(f, text))
+                           End Sub)
+        Ui.PressEnter(cell)
     End Sub
 
     ''' <summary>The visible text box of the form that shows the text.</summary>
@@ -106,14 +57,14 @@ Public Class InputTests
     Private Shared Sub RegisterShopsAndMachines()
         Main.Button_mise.PerformClick()
         With Ui.Forms.mise_touroku
-            Type(.TextBox_mise_meisyou1, "ShopA")
-            Type(.TextBox_mise_meisyou2, "ShopB")
+            Ui.Type(.TextBox_mise_meisyou1, "ShopA")
+            Ui.Type(.TextBox_mise_meisyou2, "ShopB")
             .Button_syuryou.PerformClick()
         End With
         Main.Button_kisyu.PerformClick()
         With Ui.Forms.kisyu_touroku
-            Type(.TextBox_kisyu_meisyou1, "MachA")
-            Type(.TextBox_kisyu_meisyou2, "MachB")
+            Ui.Type(.TextBox_kisyu_meisyou1, "MachA")
+            Ui.Type(.TextBox_kisyu_meisyou2, "MachB")
             Pick(Of pachinko.kisyu_touroku_kisyukubun)(.TextBox_kisyukubun2, "スロット")
             .Button_syuryou.PerformClick()
         End With
@@ -132,22 +83,22 @@ Public Class InputTests
                    Pick(Of pachinko.syushi_nyuryoku_syushikubun)(m.textbox_syushikubun(1), "現金")
                    Pick(Of pachinko.syushi_nyuryoku_mise)(m.textbox_mise(1), "ShopA")
                    Pick(Of pachinko.syushi_nyuryoku_kisyu)(m.textbox_kisyu(1), "MachA")
-                   Type(m.textbox_daibangou(1), "123")
-                   Type(m.textbox_kashidama(1), "4")
-                   Type(m.TextBox_shisyutsu1, "5000")
-                   Type(m.TextBox_syunyu1, "12000")
+                   Ui.Type(m.textbox_daibangou(1), "123")
+                   Ui.Type(m.textbox_kashidama(1), "4")
+                   Ui.Type(m.TextBox_shisyutsu1, "5000")
+                   Ui.Type(m.TextBox_syunyu1, "12000")
                    Pick(Of pachinko.syushi_nyuryoku_kadoujikan_jikan)(m.textbox_kadoujikan_jikan(1), "3")
                    Pick(Of pachinko.syushi_nyuryoku_kadoujikan_fun)(m.textbox_kadoujikan_fun(1), "5")
-                   Type(m.textbox_bikou(1), "good")
+                   Ui.Type(m.textbox_bikou(1), "good")
 
                    Pick(Of pachinko.syushi_nyuryoku_hiduke)(m.textbox_hiduke(2), "20")
                    Pick(Of pachinko.syushi_nyuryoku_syushikubun)(m.textbox_syushikubun(2), "貯玉")
                    Pick(Of pachinko.syushi_nyuryoku_mise)(m.textbox_mise(2), "ShopB")
                    Pick(Of pachinko.syushi_nyuryoku_kisyu)(m.textbox_kisyu(2), "MachB")
                    Pick(Of pachinko.syushi_nyuryoku_daibangou)(m.textbox_daibangou(2), "123")
-                   Type(m.textbox_kashidama(2), "1")
-                   Type(m.TextBox_shisyutsu2, "12000")
-                   Type(m.TextBox_syunyu2, "5000")
+                   Ui.Type(m.textbox_kashidama(2), "1")
+                   Ui.Type(m.TextBox_shisyutsu2, "12000")
+                   Ui.Type(m.TextBox_syunyu2, "5000")
                    Go(m.textbox_bikou(2))
 
                    Assert.Equal(first.ToString("yyyy-MM-dd ") & m.table_youbi(first.DayOfWeek), m.textbox_hiduke(1).Text)
@@ -156,7 +107,7 @@ Public Class InputTests
                    Assert.Equal({"貯玉", "ShopB", "MachB", "スロット", "123", "1.000", "12000", "5000", "-7000", "", "", ""}, Row(2))
                    Assert.Equal("2", m.Label_syushikensu2.Text)
 
-                   Type(m.TextBox_shisyutsu1, "abc")
+                   Ui.Type(m.TextBox_shisyutsu1, "abc")
                    Ui.Answer(Of pachinko.msgbox_okonly)("Button_kakunin")
                    Go(m.TextBox_syunyu1)
                    Assert.StartsWith("投資を正しく入力してください。", m.msgbox_msg)
@@ -185,13 +136,13 @@ Public Class InputTests
                    Go(m.textbox_kashidama(4))
                    Assert.Equal("4.000", m.textbox_kashidama(4).Text)
                    Dim listed As String() = Nothing
-                   WhenShown(Of pachinko.syushi_nyuryoku_kashidama)(
+                   Ui.WhenShown(Of pachinko.syushi_nyuryoku_kashidama)(
                        Sub(f)
                            listed = Enumerable.Range(1, 10).Select(Function(i) f.Controls.Find("TextBox_kashidama" & i, True)(0).Text).ToArray()
-                           Click(Shown(f, "1.000"))
+                           Ui.ClickBox(Shown(f, "1.000"))
                        End Sub)
                    m.textbox_kashidama(4).Text = ""
-                   PressEnter(m.textbox_kashidama(4))
+                   Ui.PressEnter(m.textbox_kashidama(4))
                    Go(m.TextBox_shisyutsu4)
                    Assert.Equal({"1.000", "4.000"}, listed.Where(Function(t) t <> "").ToArray())
                    Assert.Equal("1.000", m.textbox_kashidama(4).Text)
@@ -206,7 +157,7 @@ Public Class InputTests
                    Dim m = Main
                    Pick(Of pachinko.syushi_nyuryoku_syushikubun)(m.textbox_syushikubun(1), "現金")
                    Pick(Of pachinko.syushi_nyuryoku_mise)(m.textbox_mise(1), "ShopA")
-                   Type(m.TextBox_shisyutsu1, "1000")
+                   Ui.Type(m.TextBox_shisyutsu1, "1000")
                    Go(m.textbox_bikou(1))
                    Assert.Equal("0", m.Label_syushikensu2.Text)
                    Assert.Equal("", m.TextBox_syushi1.Text)
@@ -245,10 +196,10 @@ Public Class InputTests
                                 ({"TextBox_kashidama", "4", "99.6"}, 19, "貸玉を正しく入力してください。" & vbCr & "整数は0～99")}
                    For Each c In cases
                        Dim box = Cell(c.Item1(0), 1)
-                       Type(box, c.Item1(1))
+                       Ui.Type(box, c.Item1(1))
                        Go(m.textbox_bikou(1))
                        Dim kept = m.table_syushi(1, c.Item2)
-                       Type(box, c.Item1(2))
+                       Ui.Type(box, c.Item1(2))
                        m.msgbox_msg = ""
                        Ui.Answer(Of pachinko.msgbox_okonly)("Button_kakunin")
                        Go(m.textbox_bikou(1))
@@ -267,19 +218,19 @@ Public Class InputTests
                    Dim m = Main
                    m.table_syushi(1, 3) = "2023" : m.table_syushi(1, 4) = "12" : m.table_syushi(1, 5) = "05"
                    Go(m.textbox_hiduke(1))
-                   WhenShown(Of pachinko.syushi_nyuryoku_hiduke)(
+                   Ui.WhenShown(Of pachinko.syushi_nyuryoku_hiduke)(
                        Sub(f)
                            Dim raigetsu = CType(f.Controls.Find("Button_raigetsu", True)(0), Button)
                            raigetsu.PerformClick()
                            raigetsu.PerformClick()
-                           Click(Shown(f, "29"))
+                           Ui.ClickBox(Shown(f, "29"))
                        End Sub)
-                   PressEnter(m.textbox_hiduke(1))
+                   Ui.PressEnter(m.textbox_hiduke(1))
                    Assert.Equal("2024-02-29 木", m.textbox_hiduke(1).Text)
 
                    Go(m.textbox_hiduke(2))
                    Ui.Answer(Of pachinko.syushi_nyuryoku_hiduke)("Button_zengyou")
-                   PressEnter(m.textbox_hiduke(2))
+                   Ui.PressEnter(m.textbox_hiduke(2))
                    Assert.Equal({"2024", "02", "29"}, {m.table_syushi(2, 3), m.table_syushi(2, 4), m.table_syushi(2, 5)})
                    Assert.Equal("2024-02-29 木", m.textbox_hiduke(2).Text)
                End Sub)

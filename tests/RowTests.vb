@@ -1,6 +1,5 @@
 Imports System.Collections.Generic
 Imports System.Linq
-Imports System.Reflection
 Imports pachinko.My
 
 ''' <summary>
@@ -10,33 +9,31 @@ Imports pachinko.My
 ''' the row above.
 ''' </summary>
 Public Class RowTests
-    Private Shared ReadOnly Instance As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-
     <Fact>
     Public Sub Row_buttons_move_delete_and_insert_records()
         Ui.Run(Sub()
                    StartWithRecords(4)
                    Dim f = Ui.Forms.syushi_nyuryoku
                    f.textbox_bikou(3).Select()
-                   Click(f.Button_shita)
+                   Ui.Click(f.Button_shita)
                    Assert.Equal({"rec1", "rec2", "rec4", "rec3"}, Shown(f.textbox_bikou, 4))
                    Assert.Equal(4, f.line_y)
-                   Click(f.Button_ue)
+                   Ui.Click(f.Button_ue)
                    Assert.Equal({"rec1", "rec2", "rec3", "rec4"}, Shown(f.textbox_bikou, 4))
                    Assert.Equal(3, f.line_y)
 
                    f.textbox_bikou(2).Select()
                    Ui.Answer(Of msgbox_okcancel)("Button_cancel")
-                   Click(f.Button_gyousakujyo)
+                   Ui.Click(f.Button_gyousakujyo)
                    Assert.Equal({"rec1", "rec2", "rec3", "rec4"}, Shown(f.textbox_bikou, 4))
                    Assert.Equal("4", f.Label_syushikensu2.Text)
                    Ui.Answer(Of msgbox_okcancel)("Button_kakunin")
-                   Click(f.Button_gyousakujyo)
+                   Ui.Click(f.Button_gyousakujyo)
                    Assert.Equal({"rec1", "rec3", "rec4", ""}, Shown(f.textbox_bikou, 4))
                    Assert.Equal("3", f.Label_syushikensu2.Text)
 
                    f.textbox_bikou(1).Select()
-                   Click(f.Button_gyousounyu)
+                   Ui.Click(f.Button_gyousounyu)
                    Assert.Equal({"", "rec1", "rec3", "rec4"}, Shown(f.textbox_bikou, 4))
                    Assert.Equal({"", "101", "103", "104"}, Shown(f.textbox_daibangou, 4))
                    Assert.Equal("3", f.Label_syushikensu2.Text)
@@ -63,15 +60,15 @@ Public Class RowTests
                    ' 下に移動 on the bottom row scrolls the view one record, 上に移動 on the top row
                    ' scrolls it back; the cursor stays on the moved record.
                    f.textbox_bikou(20).Select()
-                   Click(f.Button_shita)
+                   Ui.Click(f.Button_shita)
                    Assert.Equal({20, 2}, {f.line_y, f.hyouji_pointer})
                    Assert.Equal({"rec21", "rec20"}, {f.textbox_bikou(19).Text, f.textbox_bikou(20).Text})
                    f.textbox_bikou(1).Select()
-                   Click(f.Button_ue)
+                   Ui.Click(f.Button_ue)
                    Assert.Equal({1, 1}, {f.line_y, f.hyouji_pointer})
                    Assert.Equal({"rec2", "rec1"}, Shown(f.textbox_bikou, 2))
                    ' Record 1 has nothing above it.
-                   Click(f.Button_ue)
+                   Ui.Click(f.Button_ue)
                    Assert.Equal({"rec2", "rec1"}, Shown(f.textbox_bikou, 2))
                End Sub)
     End Sub
@@ -103,7 +100,7 @@ Public Class RowTests
                    Pick(f.textbox_kadoujikan_jikan(2), "TextBox_jikan4")
                    Pick(f.textbox_kadoujikan_fun(2), "TextBox_fun5")
                    f.textbox_bangou(2).Select()
-                   Press(f.textbox_bangou(2), ControlChars.Cr)
+                   Ui.PressEnter(f.textbox_bangou(2))
                    Dim v = Ui.Forms.syushi_touroku
                    Assert.False(f.Visible)
                    Assert.Equal({"2", Today.ToString("yyyy-MM-dd ") & "日月火水木金土"(Today.DayOfWeek), "現金", "ShopA", "MachX", "パチンコ",
@@ -127,7 +124,7 @@ Public Class RowTests
                    TypeInto(f.TextBox_shisyutsu1, "500")
                    TypeInto(f.textbox_bikou(1), "no shop yet")
                    f.textbox_bangou(1).Select()
-                   GetType(Control).GetMethod("OnDoubleClick", Instance).Invoke(f.textbox_bangou(1), {EventArgs.Empty})
+                   Ui.Raise(f.textbox_bangou(1), "OnDoubleClick")
                    Dim v = Ui.Forms.syushi_touroku
                    Assert.Equal({"", "77", "500", "no shop yet"},
                                 {v.TextBox_mise.Text, v.TextBox_daibangou.Text, v.TextBox_shisyutsu.Text, v.TextBox_bikou.Text})
@@ -143,7 +140,7 @@ Public Class RowTests
                    f.VScrollBar_kensu.Value = 1
                    ' 登録 yes, 終了 cancelled: the program stays, the files hold the records.
                    AnswerInTurn("Button_kakunin", "Button_cancel")
-                   Click(f.Button_syuryou)
+                   Ui.Click(f.Button_syuryou)
                    Assert.True(f.Visible)
                    Restart()
                    f = Ui.Forms.syushi_nyuryoku
@@ -155,10 +152,10 @@ Public Class RowTests
                    f.VScrollBar_kensu.Value = 0
                    f.textbox_bikou(1).Select()
                    Ui.Answer(Of msgbox_okcancel)("Button_kakunin")
-                   Click(f.Button_gyousakujyo)
+                   Ui.Click(f.Button_gyousakujyo)
                    Assert.Equal("2", f.Label_syushikensu2.Text)
                    AnswerInTurn("Button_cancel", "Button_cancel")
-                   Click(f.Button_syuryou)
+                   Ui.Click(f.Button_syuryou)
                    Restart()
                    f = Ui.Forms.syushi_nyuryoku
                    f.VScrollBar_kensu.Value = 0
@@ -201,16 +198,6 @@ Public Class RowTests
         Ui.Forms.syushi_nyuryoku.textbox_bangou(1).Select()
     End Sub
 
-    ''' <summary>A mouse click: the button takes the focus, then clicks.</summary>
-    Private Shared Sub Click(button As Button)
-        button.Select()
-        button.PerformClick()
-    End Sub
-
-    Private Shared Sub Press(box As Control, key As Char)
-        GetType(Control).GetMethod("OnKeyPress", Instance).Invoke(box, {New KeyPressEventArgs(key)})
-    End Sub
-
     ''' <summary>Opens the cell's pick-list with the Enter key and picks the named item the same way.</summary>
     Private Shared Sub Pick(cell As TextBox, item As String)
         Dim timer As New Timer With {.Interval = 50}
@@ -220,14 +207,14 @@ Public Class RowTests
                                            timer.Dispose()
                                            Dim box = f.Controls.Find(item, True)(0)
                                            box.Select()
-                                           Press(box, ControlChars.Cr)
+                                           Ui.PressEnter(box)
                                            Exit For
                                        End If
                                    Next
                                End Sub
         timer.Start()
         cell.Select()
-        Press(cell, ControlChars.Cr)
+        Ui.PressEnter(cell)
     End Sub
 
     ''' <summary>Answers the next msgbox_okcancel boxes, one button each, in turn.</summary>

@@ -1,7 +1,6 @@
 Imports System.Collections.Generic
 Imports System.IO
 Imports System.Linq
-Imports System.Reflection
 Imports System.Text
 
 ''' <summary>設定 (settei) and 初期化 (syokika): kind names, 初期値, 収支.csv and the reset.</summary>
@@ -21,13 +20,13 @@ Public Class SettingsTests
 
                    ' Row 1's 収支区分 pick-list: its fourth box is kind 3; choosing it fills the row.
                    Dim shown As String = Nothing
-                   Pick(Sub(p As syushi_nyuryoku_syushikubun)
-                            shown = p.TextBox_syushikubun4.Text
-                            p.TextBox_syushikubun4.Select()
-                            Raise(p.TextBox_syushikubun4, "OnClick")
-                        End Sub)
+                   Ui.WhenShown(Sub(p As syushi_nyuryoku_syushikubun)
+                                    shown = p.TextBox_syushikubun4.Text
+                                    p.TextBox_syushikubun4.Select()
+                                    Ui.Raise(p.TextBox_syushikubun4, "OnClick")
+                                End Sub)
                    f.syushi_nyuryoku.textbox_syushikubun(1).Select()
-                   Raise(f.syushi_nyuryoku.textbox_syushikubun(1), "OnDoubleClick")
+                   Ui.Raise(f.syushi_nyuryoku.textbox_syushikubun(1), "OnDoubleClick")
                    Assert.Equal("カード", shown)
                    Assert.Equal("カード", f.syushi_nyuryoku.textbox_syushikubun(1).Text)
                End Sub)
@@ -159,25 +158,4 @@ Public Class SettingsTests
         Return Directory.GetFiles(Ui.DataDirectory, "*.dat").ToDictionary(
             Function(p) Path.GetFileName(p), Function(p) Convert.ToBase64String(File.ReadAllBytes(p)))
     End Function
-
-    ''' <summary>Raises a control's protected On... event method, as a click or double-click does.</summary>
-    Private Shared Sub Raise(c As Control, method As String)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Runs the action on the next modal form of type T once it is shown.</summary>
-    Private Shared Sub Pick(Of T As Form)(action As Action(Of T))
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each fm As Form In System.Windows.Forms.Application.OpenForms
-                                       If TypeOf fm Is T AndAlso fm.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           action(CType(fm, T))
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
 End Class

@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 ''' <summary>
 ''' 収支集計 (syushi_syukei) with its calendars and pick-lists. Shops and machines are put into
@@ -7,16 +6,6 @@ Imports System.Reflection
 ''' grid of 収支入力 store them (row flag "0" for a complete row, rate as "0.000").
 ''' </summary>
 Public Class SyukeiTests
-
-    ''' <summary>Shops ShopA and ShopB, machines MachX (パチンコ) and MachY (スロット).</summary>
-    Private Shared Sub ShopsAndMachines()
-        With Ui.Forms.syushi_nyuryoku
-            .table_mise(1, 2) = "ShopA" : .table_mise(1, 54) = "0"
-            .table_mise(2, 2) = "ShopB" : .table_mise(2, 54) = "0"
-            .table_kisyu(1, 2) = "MachX" : .table_kisyu(1, 54) = "0" : .table_kisyu(1, 55) = "1"
-            .table_kisyu(2, 2) = "MachY" : .table_kisyu(2, 54) = "0" : .table_kisyu(2, 55) = "2"
-        End With
-    End Sub
 
     Private Shared Sub Record(row As Integer, day As Date, kubun As Integer, mise As Integer, kisyu As Integer,
                               rate As Integer, toushi As Integer, kaishu As Integer, Optional minutes As Integer = 0)
@@ -37,36 +26,9 @@ Public Class SyukeiTests
         End With
     End Sub
 
-    ''' <summary>Runs the action on the next modal form of type T once it shows; closes it if the action left it open.</summary>
-    Private Shared Sub OnDialog(Of T As Form)(act As Action(Of T))
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           Try
-                                               act(DirectCast(f, T))
-                                           Finally
-                                               If f.Visible Then f.Close()
-                                           End Try
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
-    ''' <summary>Raises a protected On... event method of a control, as the mouse or keyboard would.</summary>
-    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
     ''' <summary>Clicks a box of a pick-list or calendar: focus first (its Enter), then Click.</summary>
     Private Shared Sub ClickBox(f As Form, name As String)
-        Dim box = f.Controls.Find(name, True)(0)
-        box.Select()
-        Raise(box, "OnClick", EventArgs.Empty)
+        Ui.ClickBox(f.Controls.Find(name, True)(0))
     End Sub
 
     Private Shared Function Texts(f As Form, prefix As String, count As Integer) As String()
@@ -85,7 +47,7 @@ Public Class SyukeiTests
 
     ''' <summary>ShopA/MachX 現金 rate 4, ShopB/MachY 現金 rate 1, ShopA/MachY 貯玉 rate 4, ShopB/MachX 現金 rate 1.</summary>
     Private Shared Sub FourRecords(day As Date)
-        ShopsAndMachines()
+        Ui.ShopsAndMachines()
         Record(1, day, 1, 1, 1, 4, 10000, 15000, 65)
         Record(2, day, 1, 2, 2, 1, 3000, 1000)
         Record(3, day, 2, 1, 2, 4, 500, 2000)
@@ -152,24 +114,24 @@ Public Class SyukeiTests
                    FourRecords(Today)
                    Dim s = OpenSyukei()
                    Dim seen As String() = Nothing
-                   OnDialog(Of syushi_syukei_kashidama)(Sub(f)
-                                                            seen = Texts(f, "TextBox_kashidama", 4)
-                                                            ClickBox(f, "TextBox_kashidama2")
-                                                        End Sub)
-                   Raise(s.TextBox_kashidama, "OnDoubleClick", EventArgs.Empty)
+                   Ui.WhenShown(Of syushi_syukei_kashidama)(Sub(f)
+                                                                seen = Texts(f, "TextBox_kashidama", 4)
+                                                                ClickBox(f, "TextBox_kashidama2")
+                                                            End Sub)
+                   Ui.Raise(s.TextBox_kashidama, "OnDoubleClick", EventArgs.Empty)
                    Assert.Equal({"全件", "1.000", "4.000", ""}, seen)
                    Assert.Equal("1.000", s.TextBox_kashidama.Text)
                    s.Button_misebetsu_syukei.PerformClick()
                    Assert.Equal({"ShopB|||8,000|1,000|-7,000", "|||||"}, {Row(1), Row(2)})
                    Assert.Equal("8,000|1,000|-7,000", Goukei())
                    ' The list opens on the chosen rate; one step up brings 全件 back into row 1.
-                   OnDialog(Of syushi_syukei_kashidama)(Sub(f)
-                                                            Dim bar = DirectCast(f.Controls.Find("VScrollBar_kensu", True)(0), VScrollBar)
-                                                            Assert.Equal("1.000", f.Controls.Find("TextBox_kashidama1", True)(0).Text)
-                                                            bar.Value = 0
-                                                            ClickBox(f, "TextBox_kashidama1")
-                                                        End Sub)
-                   Raise(s.TextBox_kashidama, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                   Ui.WhenShown(Of syushi_syukei_kashidama)(Sub(f)
+                                                                Dim bar = DirectCast(f.Controls.Find("VScrollBar_kensu", True)(0), VScrollBar)
+                                                                Assert.Equal("1.000", f.Controls.Find("TextBox_kashidama1", True)(0).Text)
+                                                                bar.Value = 0
+                                                                ClickBox(f, "TextBox_kashidama1")
+                                                            End Sub)
+                   Ui.Raise(s.TextBox_kashidama, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                    Assert.Equal("全件", s.TextBox_kashidama.Text)
                    s.Button_misebetsu_syukei.PerformClick()
                    Assert.Equal("20,000|24,000|4,000", Goukei())
@@ -182,8 +144,8 @@ Public Class SyukeiTests
                    Ui.Start()
                    FourRecords(Today)
                    Dim s = OpenSyukei()
-                   OnDialog(Of syushi_syukei_syushikubun)(Sub(f) ClickBox(f, "TextBox_syushikubun3"))
-                   Raise(s.TextBox_syushikubun, "OnDoubleClick", EventArgs.Empty)
+                   Ui.WhenShown(Of syushi_syukei_syushikubun)(Sub(f) ClickBox(f, "TextBox_syushikubun3"))
+                   Ui.Raise(s.TextBox_syushikubun, "OnDoubleClick", EventArgs.Empty)
                    Assert.Equal("貯玉", s.TextBox_syushikubun.Text)
                    s.Button_misebetsu_syukei.PerformClick()
                    Assert.Equal({"ShopA|||2,000|8,000|6,000", "|||||"}, {Row(1), Row(2)})
@@ -216,11 +178,11 @@ Public Class SyukeiTests
                    Dim s = OpenSyukei()
                    s.Button_misebetsu_syukei.PerformClick()
                    ' In the start calendar: 来月, then day 1 of that month, which is after today.
-                   OnDialog(Of syushi_syukei_start_hiduke)(Sub(f)
-                                                               DirectCast(f.Controls.Find("Button_raigetsu", True)(0), Button).PerformClick()
-                                                               ClickBox(f, "TextBox_hiduke_hi" & (1 + New Date(s.start_nen, s.start_tsuki, 1).DayOfWeek))
-                                                           End Sub)
-                   Raise(s.TextBox_start_hiduke, "OnDoubleClick", EventArgs.Empty)
+                   Ui.WhenShown(Of syushi_syukei_start_hiduke)(Sub(f)
+                                                                   DirectCast(f.Controls.Find("Button_raigetsu", True)(0), Button).PerformClick()
+                                                                   ClickBox(f, "TextBox_hiduke_hi" & (1 + New Date(s.start_nen, s.start_tsuki, 1).DayOfWeek))
+                                                               End Sub)
+                   Ui.Raise(s.TextBox_start_hiduke, "OnDoubleClick", EventArgs.Empty)
                    Dim first = Today.AddDays(1 - Today.Day).AddMonths(1)
                    Assert.StartsWith(first.ToString("yyyy-MM-dd"), s.TextBox_start_hiduke.Text)
                    Ui.Answer(Of msgbox_okonly)("Button_kakunin")
@@ -235,7 +197,7 @@ Public Class SyukeiTests
     Public Sub Dates_are_inclusive_incomplete_records_are_left_out_and_no_match_says_so()
         Ui.Run(Sub()
                    Ui.Start()
-                   ShopsAndMachines()
+                   Ui.ShopsAndMachines()
                    Dim d = New Date(2025, 3, 2)
                    With Ui.Forms.syushi_nyuryoku
                        .syushi_syukei_start_nen = 2025 : .syushi_syukei_start_tsuki = 3 : .syushi_syukei_start_hi = 2
@@ -251,8 +213,8 @@ Public Class SyukeiTests
                    s.Button_misebetsu_syukei.PerformClick()
                    Assert.Equal("ShopA|||10,000|0|-10,000", Row(1))
                    Assert.Equal("10,000|0|-10,000", Goukei())
-                   OnDialog(Of syushi_syukei_syushikubun)(Sub(f) ClickBox(f, "TextBox_syushikubun3"))
-                   Raise(s.TextBox_syushikubun, "OnDoubleClick", EventArgs.Empty)
+                   Ui.WhenShown(Of syushi_syukei_syushikubun)(Sub(f) ClickBox(f, "TextBox_syushikubun3"))
+                   Ui.Raise(s.TextBox_syushikubun, "OnDoubleClick", EventArgs.Empty)
                    Ui.Answer(Of msgbox_okonly)("Button_kakunin")
                    s.Button_misebetsu_syukei.PerformClick()
                    Assert.Equal("対象の収支データは件数0件です", Ui.Forms.syushi_nyuryoku.msgbox_msg)
@@ -264,23 +226,23 @@ Public Class SyukeiTests
     Public Sub Calendar_min_max_and_day_pick_set_the_dates()
         Ui.Run(Sub()
                    Ui.Start()
-                   ShopsAndMachines()
+                   Ui.ShopsAndMachines()
                    Record(1, New Date(2025, 3, 2), 1, 1, 1, 4, 1000, 0)
                    Record(2, New Date(2025, 4, 5), 1, 1, 1, 4, 2000, 0)
                    Record(3, New Date(2025, 6, 7), 1, 1, 1, 4, 4000, 0)
                    Ui.Forms.syushi_nyuryoku.table_syushi(3, 2) = "1"
                    Dim s = OpenSyukei()
-                   OnDialog(Of syushi_syukei_start_hiduke)(Sub(f) DirectCast(f.Controls.Find("Button_saisyou", True)(0), Button).PerformClick())
-                   Raise(s.TextBox_start_hiduke, "OnDoubleClick", EventArgs.Empty)
-                   OnDialog(Of syushi_syukei_end_hiduke)(Sub(f) DirectCast(f.Controls.Find("Button_saidai", True)(0), Button).PerformClick())
-                   Raise(s.TextBox_end_hiduke, "OnDoubleClick", EventArgs.Empty)
+                   Ui.WhenShown(Of syushi_syukei_start_hiduke)(Sub(f) DirectCast(f.Controls.Find("Button_saisyou", True)(0), Button).PerformClick())
+                   Ui.Raise(s.TextBox_start_hiduke, "OnDoubleClick", EventArgs.Empty)
+                   Ui.WhenShown(Of syushi_syukei_end_hiduke)(Sub(f) DirectCast(f.Controls.Find("Button_saidai", True)(0), Button).PerformClick())
+                   Ui.Raise(s.TextBox_end_hiduke, "OnDoubleClick", EventArgs.Empty)
                    Assert.Equal({"2025-03-02 日", "2025-04-05 土"}, {s.TextBox_start_hiduke.Text, s.TextBox_end_hiduke.Text})
                    ' End calendar: 先月 from April 2025, then the 31st of March (a Monday, cell 31 + 6).
-                   OnDialog(Of syushi_syukei_end_hiduke)(Sub(f)
-                                                             DirectCast(f.Controls.Find("Button_sengetsu", True)(0), Button).PerformClick()
-                                                             ClickBox(f, "TextBox_hiduke_hi37")
-                                                         End Sub)
-                   Raise(s.TextBox_end_hiduke, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                   Ui.WhenShown(Of syushi_syukei_end_hiduke)(Sub(f)
+                                                                 DirectCast(f.Controls.Find("Button_sengetsu", True)(0), Button).PerformClick()
+                                                                 ClickBox(f, "TextBox_hiduke_hi37")
+                                                             End Sub)
+                   Ui.Raise(s.TextBox_end_hiduke, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                    Assert.Equal("2025-03-31 月", s.TextBox_end_hiduke.Text)
                    s.Button_misebetsu_syukei.PerformClick()
                    Assert.Equal("1,000|0|-1,000", Goukei())

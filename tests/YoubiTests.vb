@@ -1,6 +1,5 @@
 Imports System.Drawing
 Imports System.Linq
-Imports System.Reflection
 
 ''' <summary>
 ''' 曜日別集計 (youbibetsu_syukei): totals per weekday, its filters, calendars and pick-lists.
@@ -19,16 +18,6 @@ Public Class YoubiTests
             Return Ui.Forms.youbibetsu_syukei
         End Get
     End Property
-
-    ''' <summary>Shops 1 and 2 and machines 1 (パチンコ) and 2 (スロット).</summary>
-    Private Sub Lists()
-        With Nyuryoku
-            .table_mise(1, 2) = "ShopA" : .table_mise(1, 54) = "0"
-            .table_mise(2, 2) = "ShopB" : .table_mise(2, 54) = "0"
-            .table_kisyu(1, 2) = "MachX" : .table_kisyu(1, 54) = "0" : .table_kisyu(1, 55) = "1"
-            .table_kisyu(2, 2) = "MachY" : .table_kisyu(2, 54) = "0" : .table_kisyu(2, 55) = "2"
-        End With
-    End Sub
 
     ''' <summary>
     ''' A row as the grid stores it: 3-5 date, 7 収支区分, 8 店, 9 機種, 10 台番号, 15/16 時間/分,
@@ -54,32 +43,17 @@ Public Class YoubiTests
         End With
     End Sub
 
-    ''' <summary>Presses Enter in a box, as a user does to open a pick-list or pick a row.</summary>
-    Private Shared Sub Press(box As Control)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance) _
-            .Invoke(box, {New KeyPressEventArgs(ChrW(13))})
-    End Sub
-
     ''' <summary>
     ''' Once the modal form T shows, moves to its named row box and presses Enter there. A pick
     ''' that does not close the form closes it, so a failed pick fails the test instead of hanging.
     ''' </summary>
     Private Shared Sub Pick(Of T As Form)(box As String)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In System.Windows.Forms.Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           Dim row = f.Controls.Find(box, True)(0)
-                                           row.Select()
-                                           Press(row)
-                                           If f.Visible Then f.Close()
-                                           Exit For
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
+        Ui.WhenShown(Of T)(Sub(f)
+                               Dim row = f.Controls.Find(box, True)(0)
+                               row.Select()
+                               Ui.PressEnter(row)
+                               If f.Visible Then f.Close()
+                           End Sub)
     End Sub
 
     ''' <summary>投資 回収 収支 時間 分 時給 割数 of weekday line n (1 = 日 ... 7 = 土) or "_goukei".</summary>
@@ -96,16 +70,16 @@ Public Class YoubiTests
     Private Sub OpenAllDates()
         Nyuryoku.Button_youbibetsu_syukei.PerformClick()
         Ui.Answer(Of youbibetsu_syukei_start_hiduke)("Button_saisyou")
-        Press(Youbi.TextBox_start_hiduke)
+        Ui.PressEnter(Youbi.TextBox_start_hiduke)
         Ui.Answer(Of youbibetsu_syukei_end_hiduke)("Button_saidai")
-        Press(Youbi.TextBox_end_hiduke)
+        Ui.PressEnter(Youbi.TextBox_end_hiduke)
     End Sub
 
     <Fact>
     Public Sub Weekday_totals_with_shop_filter_calendars_and_date_check()
         Ui.Run(Sub()
                    Ui.Start()
-                   Lists()
+                   Ui.ShopsAndMachines()
                    Record(1, #2024-06-01#, 1, 1, 1, "101", 120, 10000, 15000, 4)   ' 土
                    Record(2, #2024-06-02#, 1, 2, 1, "102", 60, 8000, 20000, 4)     ' 日
                    Record(3, #2024-06-03#, 1, 1, 2, "101", 30, 5000, 0, 4)         ' 月
@@ -130,7 +104,7 @@ Public Class YoubiTests
                    Assert.Equal(Color.LightGreen.ToArgb(), graph.GetPixel(95, 35).ToArgb())
 
                    Pick(Of youbibetsu_syukei_mise)("TextBox_mise2")
-                   Press(Youbi.TextBox_mise)
+                   Ui.PressEnter(Youbi.TextBox_mise)
                    Assert.Equal("ShopA", Youbi.TextBox_mise.Text)
                    Syukei()
                    Assert.Equal("2", Youbi.Label_taisyoukensu2.Text)
@@ -140,7 +114,7 @@ Public Class YoubiTests
 
                    ' 2024-06-01 is a Saturday, so 9 June sits in cell 15; it is after the end date.
                    Pick(Of youbibetsu_syukei_start_hiduke)("TextBox_hiduke_hi15")
-                   Press(Youbi.TextBox_start_hiduke)
+                   Ui.PressEnter(Youbi.TextBox_start_hiduke)
                    Assert.Equal("2024-06-09 日", Youbi.TextBox_start_hiduke.Text)
                    Ui.Answer(Of msgbox_okonly)("Button_kakunin")
                    Syukei()
@@ -153,7 +127,7 @@ Public Class YoubiTests
     Public Sub Date_range_cash_conversion_and_category_filter()
         Ui.Run(Sub()
                    Ui.Start()
-                   Lists()
+                   Ui.ShopsAndMachines()
                    Record(1, #2024-06-02#, 1, 1, 1, "101", 60, 10000, 15000, 4)    ' 日 現金 (yen)
                    Record(2, #2024-06-01#, 1, 1, 1, "101", 60, 1000, 0, 4)         ' 土 before 最小
                    Record(3, #2024-06-10#, 1, 1, 1, "101", 60, 1000, 0, 4)         ' 月 after 最大
@@ -172,7 +146,7 @@ Public Class YoubiTests
                    Assert.Equal("250 1,000 750 1 0 750 40", Line("2"))
 
                    Pick(Of youbibetsu_syukei_syushikubun)("TextBox_syushikubun3")
-                   Press(Youbi.TextBox_syushikubun)
+                   Ui.PressEnter(Youbi.TextBox_syushikubun)
                    Assert.Equal("貯玉", Youbi.TextBox_syushikubun.Text)
                    Syukei()
                    Assert.Equal("1", Youbi.Label_taisyoukensu2.Text)
@@ -185,13 +159,13 @@ Public Class YoubiTests
     Public Sub Rate_list_offers_the_rates_typed_in_and_is_kept_for_the_next_opening()
         Ui.Run(Sub()
                    Ui.Start()
-                   Lists()
+                   Ui.ShopsAndMachines()
                    Record(1, #2024-06-02#, 1, 1, 1, "101", 60, 10000, 15000, 4)
                    Record(2, #2024-06-03#, 1, 1, 1, "101", 60, 3000, 1000, 2)
                    OpenAllDates()
                    ' Rows: 全件, 2.000, 4.000.
                    Pick(Of youbibetsu_syukei_kashidama)("TextBox_kashidama3")
-                   Press(Youbi.TextBox_kashidama)
+                   Ui.PressEnter(Youbi.TextBox_kashidama)
                    Assert.Equal("4.000", Youbi.TextBox_kashidama.Text)
                    Youbi.CheckBox_genkinkansan.Checked = False
                    Syukei()
@@ -213,26 +187,26 @@ Public Class YoubiTests
     Public Sub Machine_number_kind_and_machine_filters_down_to_no_records()
         Ui.Run(Sub()
                    Ui.Start()
-                   Lists()
+                   Ui.ShopsAndMachines()
                    Record(1, #2024-06-02#, 1, 1, 1, "101", 60, 1000, 2000, 4)     ' 日 MachX パチンコ
                    Record(2, #2024-06-03#, 1, 1, 2, "102", 60, 1000, 2000, 4)     ' 月 MachY スロット
                    Record(3, #2024-06-04#, 1, 1, 2, "101", 60, 1000, 2000, 4)     ' 火 MachY スロット
                    OpenAllDates()
                    ' 台番号 rows: 全件, 101, 102.
                    Pick(Of youbibetsu_syukei_daibangou)("TextBox_daibangou2")
-                   Press(Youbi.TextBox_daibangou)
+                   Ui.PressEnter(Youbi.TextBox_daibangou)
                    Assert.Equal("101", Youbi.TextBox_daibangou.Text)
                    Syukei()
                    Assert.Equal("2", Youbi.Label_taisyoukensu2.Text)
                    ' 機種区分 rows: 全件, パチンコ, スロット.
                    Pick(Of youbibetsu_syukei_kisyukubun)("TextBox_kisyukubun3")
-                   Press(Youbi.TextBox_kisyukubun)
+                   Ui.PressEnter(Youbi.TextBox_kisyukubun)
                    Syukei()
                    Assert.Equal("1", Youbi.Label_taisyoukensu2.Text)
                    Assert.Equal("1,000 2,000 1,000 1 0 1,000 20", Line("3"))
                    ' 機種 rows: 全件, MachX, MachY; MachX is no スロット, so nothing is left.
                    Pick(Of youbibetsu_syukei_kisyu)("TextBox_kisyu2")
-                   Press(Youbi.TextBox_kisyu)
+                   Ui.PressEnter(Youbi.TextBox_kisyu)
                    Assert.Equal("MachX", Youbi.TextBox_kisyu.Text)
                    Ui.Answer(Of msgbox_okonly)("Button_kakunin")
                    Syukei()
