@@ -37,8 +37,6 @@ Friend Module Ui
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
             ready.WaitOne()
-            AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Finish(t)
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Finish(t)
         End If
         Dim err As Exception = Nothing
         invoker.Invoke(New MethodInvoker(Sub()
@@ -49,16 +47,6 @@ Friend Module Ui
                                              End Try
                                          End Sub))
         If err IsNot Nothing Then Throw New Exception(err.Message, err)
-    End Sub
-
-    ''' <summary>Closes the forms and ends the UI thread's loop, so no abort meets it mid-paint.</summary>
-    Private Sub Finish(t As Thread)
-        If Not t.IsAlive Then Return
-        invoker.Invoke(New MethodInvoker(Sub()
-                                             DisposeForms()
-                                             System.Windows.Forms.Application.ExitThread()
-                                         End Sub))
-        t.Join(5000)
     End Sub
 
     Private Sub DisposeForms()
