@@ -317,14 +317,11 @@ Partial Public Class syushi_ichiran
 
 
                                                     If w_jikan <> 0 Then
-                                                        ' The per-minute figure is rounded before
-                                                        ' multiplying by 60, so row values are always
-                                                        ' multiples of 60. A balance of 1000 over 90 minutes
-                                                        ' gives round(11.1) = 11, then 660. Zero minutes
-                                                        ' leaves 0.
-                                                        w_jikyu = Math.Round(w_minutes / w_jikan)
+                                                        ' The balance per minute times 60, rounded, as on the
+                                                        ' other screens: 1000 over 90 minutes gives 667.
+                                                        ' Zero minutes leaves 0.
+                                                        w_jikyu = Math.Round(w_minutes / w_jikan * 60)
                                                     End If
-                                                    w_jikyu = w_jikyu * 60
 
 
                                                     table_ruikei(line_cnt, 14) = w_jikyu

@@ -219,7 +219,9 @@ Public Class IchiranTests
                    Assert.False(f.TextBox_ruikeisyushi1.Visible)
                    Dim cell = Function(name As String, i As Integer) Hidden(Of TextBox())(f, name)(i).Text
                    Assert.True(Hidden(Of TextBox())(f, "textbox_jikyu")(1).Visible)
-                   Assert.Equal("4.000 2 2,520 15", String.Join(" ", cell("textbox_meisai_kashidama", 1), cell("textbox_kadoujikan_jikan", 1), cell("textbox_jikyu", 1), cell("textbox_warisu", 1)))
+                   ' 時給 is 収支 over minutes times 60: 5,000 over 120 minutes is 2,500; no minutes gives 0.
+                   Assert.Equal("4.000 2 2,500 15", String.Join(" ", cell("textbox_meisai_kashidama", 1), cell("textbox_kadoujikan_jikan", 1), cell("textbox_jikyu", 1), cell("textbox_warisu", 1)))
+                   Assert.Equal("0", cell("textbox_jikyu", 2))
                    Assert.Equal("memo4", cell("textbox_bikou", 4))
                    Assert.Equal("6,500 13", Hidden(Of TextBox)(f, "textbox_jikyu_goukei").Text & " " & Hidden(Of TextBox)(f, "textbox_warisu_goukei").Text)
 
