@@ -16,6 +16,7 @@ Public NotInheritable Class SplashScreen
         ' title.
         e.Graphics.DrawString(My.Resources.title_msg, buf_font, Brushes.DarkGray, 101, 141)
         e.Graphics.DrawString(My.Resources.title_msg, buf_font, Brushes.White, 100, 140)
+        buf_font.Dispose()
     End Sub
 #End Region
 
