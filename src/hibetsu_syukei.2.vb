@@ -32,6 +32,11 @@ Partial Public Class hibetsu_syukei
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                graph_syukei2.Dispose()
+                graph_syukei1.Dispose()
+                font_10.Dispose()
+            End If
         Finally
             ' Runs in Finally so the base form is released even if components.Dispose throws.
             MyBase.Dispose(disposing)
