@@ -251,9 +251,9 @@ Partial Public Class hibetsu_syukei
             textbox_warisu(index).TabIndex = 2000 + index * 100 + 9
         Next
 
-        Button_hibetsu_syukei.TabIndex = 4001
-        Button_tsukibetsu_syukei.TabIndex = 4002
-        VScrollBar_syukei.TabIndex = 4003
+        Button_hibetsu_syukei.TabIndex = 4101
+        Button_tsukibetsu_syukei.TabIndex = 4102
+        VScrollBar_syukei.TabIndex = 4103
 
         Button_syuryou.TabIndex = 5001
 
