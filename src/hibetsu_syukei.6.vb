@@ -105,6 +105,7 @@ Partial Public Class hibetsu_syukei
 
         dlg = New hibetsu_syukei_start_hiduke
         dlg.ShowDialog(CType(Me, IWin32Window))
+        dlg.Dispose()
     End Sub
 
     Private Sub syushi_syukei_end_hiduke_show()
@@ -112,6 +113,7 @@ Partial Public Class hibetsu_syukei
 
         dlg = New hibetsu_syukei_end_hiduke
         dlg.ShowDialog(CType(Me, IWin32Window))
+        dlg.Dispose()
     End Sub
     Private Sub TextBox_end_hiduke_Enter(sender As Object, e As EventArgs) Handles TextBox_end_hiduke.Enter
         Label_msg.Text = My.Resources.syuryouhiduke_sentaku_msg
@@ -156,6 +158,7 @@ Partial Public Class hibetsu_syukei
             Dim dlg As msgbox_okonly
             dlg = New msgbox_okonly
             dlg.ShowDialog(CType(Me, IWin32Window))
+            dlg.Dispose()
             ' Focus goes back to the start date box, and its Enter handler shows the prompt and
             ' the pink background again.
             TextBox_start_hiduke.Select()
