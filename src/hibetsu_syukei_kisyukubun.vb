@@ -107,6 +107,8 @@ Public Class hibetsu_syukei_kisyukubun
     'カーソル位置から機種区分を選択
     Private Sub kisyukubun_sentaku()
 
+        If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 19) = "" Then Exit Sub
+
         Select Case line_y
             Case 2
                 ' These colours match the ForeColor the designer gives rows 2 and 3.
