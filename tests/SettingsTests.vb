@@ -82,6 +82,12 @@ Public Class SettingsTests
                        """2"",""2024-5-4 土"",""貯玉"",""駅前"",""沖"","""",""7"",""4.000"",""10000"",""3000"",""-7000"","""","""","""""},
                        File.ReadAllLines(csv, SJis))
                    Assert.Contains("収支.csv", f.settei.Label_msg.Text)
+
+                   ' A double quote in a note is doubled, so the field stays one field.
+                   f.syushi_nyuryoku.table_syushi(2, 31) = "台""A"""
+                   Ui.Answer(Of msgbox_okcancel)("Button_kakunin")
+                   f.settei.Button_csv.PerformClick()
+                   Assert.EndsWith(",""台""""A""""""", File.ReadAllLines(csv, SJis)(2))
                    f.settei.Close()
                End Sub)
     End Sub
