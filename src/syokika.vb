@@ -62,6 +62,7 @@ Public Class syokika
 
             Dim msgbox_f As New msgbox_okcancel
             msgbox_f.ShowDialog(Me)
+            msgbox_f.Dispose()
 
             ' msgbox_no is reset to 0 before the dialog, so only an explicit 1 from the dialog
             ' starts the reset.
@@ -117,6 +118,7 @@ Public Class syokika
 
                     Dim msgbox_f1 As New msgbox_okonly
                     msgbox_f1.ShowDialog(Me)
+                    msgbox_f1.Dispose()
                     'フォームを閉じる
                     Close()
                 Case 2
