@@ -32,6 +32,7 @@ Partial Public Class syushi_ichiran
         For loop1 = 1 To 21
             graph_syukei_kankin2.DrawLine(pen1, loop1 * 10, 0, loop1 * 10, Me.picturebox_graph_kankin.Height - 1)
         Next
+        pen1.Dispose()
         ' Solid light lines at 50, 100 and 150 mark half and full scale on each side of the axis.
         For loop1 = 1 To 3
             graph_syukei_kankin2.DrawLine(Pens.LightBlue, loop1 * 50, 0, loop1 * 50, Me.picturebox_graph_kankin.Height - 1)
