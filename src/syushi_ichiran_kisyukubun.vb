@@ -80,6 +80,7 @@ Public Class syushi_ichiran_kisyukubun
 
 
         ' Categories 1 and 2 take the same text colors as rows 2 and 3 here.
+        If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 19) = "" Then Exit Sub
         Select Case line_y - 1
             Case 1
                 syushi_ichiran.TextBox_kisyukubun0.ForeColor = Color.Aqua
