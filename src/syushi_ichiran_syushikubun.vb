@@ -102,18 +102,6 @@ Public Class syushi_ichiran_syushikubun
     Private Sub syushikubun_sentaku()
         Dim p_form As pachinko.syushi_ichiran = syushi_ichiran
 
-        '※色を設定
-        Select Case line_y
-            ' These are the colours the designer gives rows 2 and 3; Fuchsia and Magenta are the
-            ' same colour.
-            Case = 2
-                p_form.TextBox_syushikubun0.ForeColor = Color.Blue
-            Case = 3
-                p_form.TextBox_syushikubun0.ForeColor = Color.Fuchsia
-            Case Else
-                p_form.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
-        End Select
-
         '※選択した区分を親画面へ反映
         If line_y = 1 Then
             p_form.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
@@ -125,6 +113,17 @@ Public Class syushi_ichiran_syushikubun
         Else
             ' Only a row with a non-empty name is written back. An empty row changes no text or
             ' number, and the picker stays open.
+            '※色を設定
+            Select Case line_y
+                ' These are the colours the designer gives rows 2 and 3; Fuchsia and Magenta are the
+                ' same colour.
+                Case = 2
+                    p_form.TextBox_syushikubun0.ForeColor = Color.Blue
+                Case = 3
+                    p_form.TextBox_syushikubun0.ForeColor = Color.Fuchsia
+                Case Else
+                    p_form.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
+            End Select
             p_form.TextBox_syushikubun0.Text = syushi_nyuryoku.table_control(line_y + 9)
             p_form.syushikubun_bangou = line_y - 1
             Me.Close()
