@@ -113,7 +113,7 @@ Partial Public Class syushi_nyuryoku
         table_youbi(5) = "金"
         table_youbi(6) = "土"
         Label_msg.Text = My.Resources.data_read_kanryou_msg
-        Label_mise.Refresh()
+        Label_msg.Refresh()
     End Sub
 
     Sub syushi_hyouji()
