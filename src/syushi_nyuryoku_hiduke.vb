@@ -422,6 +422,10 @@ Public Class syushi_nyuryoku_hiduke
         hi_ichi = 37
     End Sub
 
+    Private Sub TextBox_hiduke_hi38_Enter(sender As Object, e As EventArgs) Handles TextBox_hiduke_hi38.Enter
+        hi_ichi = 38
+    End Sub
+
 
     Private Sub TextBox_hiduke_hi39_Enter(sender As Object, e As EventArgs) Handles TextBox_hiduke_hi39.Enter
         hi_ichi = 39
@@ -429,6 +433,10 @@ Public Class syushi_nyuryoku_hiduke
 
     Private Sub TextBox_hiduke_hi40_Enter(sender As Object, e As EventArgs) Handles TextBox_hiduke_hi40.Enter
         hi_ichi = 40
+    End Sub
+
+    Private Sub TextBox_hiduke_hi41_Enter(sender As Object, e As EventArgs) Handles TextBox_hiduke_hi41.Enter
+        hi_ichi = 41
     End Sub
 
     Private Sub TextBox_hiduke_hi42_Enter(sender As Object, e As EventArgs) Handles TextBox_hiduke_hi42.Enter

@@ -218,14 +218,23 @@ Public Class InputTests
                    Dim m = Main
                    m.table_syushi(1, 3) = "2023" : m.table_syushi(1, 4) = "12" : m.table_syushi(1, 5) = "05"
                    Go(m.textbox_hiduke(1))
+                   Dim blankLeftOpen As Boolean
                    Ui.WhenShown(Of pachinko.syushi_nyuryoku_hiduke)(
                        Sub(f)
                            Dim raigetsu = CType(f.Controls.Find("Button_raigetsu", True)(0), Button)
                            raigetsu.PerformClick()
                            raigetsu.PerformClick()
+                           ' Cells 41 and 38 lie past February's last day: clicked after a day had
+                           ' the focus, they pick nothing.
+                           For Each blank In {"41", "38"}
+                               Shown(f, "1").Select()
+                               Ui.ClickBox(CType(f.Controls.Find("TextBox_hiduke_hi" & blank, True)(0), TextBox))
+                           Next
+                           blankLeftOpen = f.Visible
                            Ui.ClickBox(Shown(f, "29"))
                        End Sub)
                    Ui.PressEnter(m.textbox_hiduke(1))
+                   Assert.True(blankLeftOpen)
                    Assert.Equal("2024-02-29 木", m.textbox_hiduke(1).Text)
 
                    Go(m.textbox_hiduke(2))
