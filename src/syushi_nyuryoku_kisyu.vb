@@ -5,7 +5,7 @@ Public Class syushi_nyuryoku_kisyu
     Dim line_y As Integer
     Dim kisyu_hyouji_pointer As Integer
 
-    Dim table_kisyu2(1000, 4) As String
+    Dim table_kisyu2(1001, 4) As String
     Dim kisyu2_cnt As Integer
 
     Private Sub syushi_nyuryoku_kisyu_Closing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
