@@ -5,7 +5,7 @@ Public Class syushi_nyuryoku_mise
     ''' <summary>
     ''' Row 1 is the undecided entry; column 1 holds the hall code and column 2 the name.
     ''' </summary>
-    Dim table_mise2(1000, 2) As String
+    Dim table_mise2(1001, 2) As String
     Dim mise2_cnt As Integer
     Dim mise_touroku_flg As Integer = 0
 
