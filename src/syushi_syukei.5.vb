@@ -84,6 +84,7 @@ Partial Public Class syushi_syukei
             graph_syukei2.DrawLine(Pens.Blue, 0, x * 21 - 1, 199, x * 21 - 1)
         Next
         graph_syukei2.DrawRectangle(Pens.Blue, 0, 0, 199, 440)
+        dot_pen.Dispose()
     End Sub
 
 
@@ -255,6 +256,7 @@ Partial Public Class syushi_syukei
             End With
             Dim msgbox_dialog As New msgbox_okonly
             msgbox_dialog.ShowDialog(Me)
+            msgbox_dialog.Dispose()
         End If
 
     End Sub
@@ -555,7 +557,7 @@ Partial Public Class syushi_syukei
             With syushi_nyuryoku
                 .msgbox_title = My.Resources.title_msg & "　収支集計"
                 .msgbox_msg = "対象の収支データは件数0件です"
-                .msgbox_x = (Me.Left + Math.Round(Me.Width / 2)) - 200
+                .msgbox_x = (Me.Left + Math.Round(Me.Width / 2)) - 150
                 .msgbox_y = (Me.Top + Math.Round(Me.Height / 2)) - 75
                 .msgbox_width = 300
                 .msgbox_height = 150
