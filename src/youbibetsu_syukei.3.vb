@@ -524,6 +524,7 @@ Partial Public Class youbibetsu_syukei
             ' Light dashed lines every 10 px, each a tenth of one side's scale.
             graph_syukei2.DrawLine(pen1, loop_line * 10, 0, loop_line * 10, 167) '10刻みで線を引く
         Next
+        pen1.Dispose()
 
         For loop_line = 1 To 3
             ' Solid lines at 50, 100 and 150 px mark half of each side's scale.
