@@ -36,6 +36,7 @@ Partial Public Class youbibetsu_syukei
         Dim daibangou As New youbibetsu_syukei_daibangou
         ''台名候補フォームを表示してる間は親をロック
         daibangou.ShowDialog(Me)
+        daibangou.Dispose()
 
     End Sub
     Private Sub TextBox_daibangou_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_daibangou.Enter
@@ -113,6 +114,7 @@ Partial Public Class youbibetsu_syukei
         Dim kashidama_sentaku As New youbibetsu_syukei_kashidama
         ''貸玉候補フォームを表示してる間は親をロック
         kashidama_sentaku.ShowDialog(Me)
+        kashidama_sentaku.Dispose()
     End Sub
 
     ''' <summary>
@@ -223,12 +225,14 @@ Partial Public Class youbibetsu_syukei
         Dim syukei_start As New youbibetsu_syukei_start_hiduke
         ''開始日カレンダーを表示してる間は親をロック
         syukei_start.ShowDialog(Me)
+        syukei_start.Dispose()
     End Sub
     Private Sub syushi_syukei_end_hiduke_show()
         ''収支入力初期値検索終了日閲覧フォームを表示する
         Dim syushi_syukei_end As New youbibetsu_syukei_end_hiduke
         ''検索終了日選択フォームを表示してる間は親をロック
         syushi_syukei_end.ShowDialog(Me)
+        syushi_syukei_end.Dispose()
     End Sub
 
     Private Sub TextBox_end_hiduke_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_end_hiduke.Enter
@@ -283,6 +287,7 @@ Partial Public Class youbibetsu_syukei
             msg.msgbox_no = 0
             Dim msgbox As New msgbox_okonly
             msgbox.ShowDialog(Me)
+            msgbox.Dispose()
 
             ''エラーのときはフォーカスをテキストボックスに戻す
             TextBox_start_hiduke.Select()
