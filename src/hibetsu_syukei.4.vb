@@ -528,6 +528,7 @@ Partial Public Class hibetsu_syukei
             End With
             Dim frm_msgbox As New msgbox_okonly
             frm_msgbox.ShowDialog(Me)
+            frm_msgbox.Dispose()
         End If
     End Sub
 

@@ -555,6 +555,7 @@ Partial Public Class hibetsu_syukei
             End With
             Dim msgbox_okonly_form As New msgbox_okonly
             msgbox_okonly_form.ShowDialog(Me)
+            msgbox_okonly_form.Dispose()
         End If
 
     End Sub
@@ -693,6 +694,7 @@ Partial Public Class hibetsu_syukei
         Dim syushikubun_form As New hibetsu_syukei_syushikubun
 
         syushikubun_form.ShowDialog(Me)
+        syushikubun_form.Dispose()
     End Sub
 
     Private Sub TextBox_syushikubun_Enter(sender As Object, e As EventArgs) Handles TextBox_syushikubun.Enter
@@ -727,6 +729,7 @@ Partial Public Class hibetsu_syukei
 
 
         kisyu_form.ShowDialog(Me)
+        kisyu_form.Dispose()
     End Sub
 
     Private Sub TextBox_kisyu_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyu.Enter
@@ -758,6 +761,7 @@ Partial Public Class hibetsu_syukei
 
 
         mise_form.ShowDialog(Me)
+        mise_form.Dispose()
     End Sub
 
 
@@ -785,6 +789,7 @@ Partial Public Class hibetsu_syukei
         Dim kisyukubun_form As New hibetsu_syukei_kisyukubun
 
         kisyukubun_form.ShowDialog(Me)
+        kisyukubun_form.Dispose()
 
     End Sub
 
@@ -815,6 +820,7 @@ Partial Public Class hibetsu_syukei
         Dim daibangou_form As New hibetsu_syukei_daibangou
 
         daibangou_form.ShowDialog(Me)
+        daibangou_form.Dispose()
     End Sub
 
     Private Sub TextBox_daibangou_Enter(sender As Object, e As EventArgs) Handles TextBox_daibangou.Enter
@@ -931,6 +937,7 @@ Partial Public Class hibetsu_syukei
         Dim kashidama_form As New hibetsu_syukei_kashidama
 
         kashidama_form.ShowDialog(Me)
+        kashidama_form.Dispose()
     End Sub
 
 End Class

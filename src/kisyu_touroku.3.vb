@@ -365,6 +365,7 @@ Partial Public Class kisyu_touroku
     Private Sub kisyukubun_show()
         Dim kisyukubun As New kisyu_touroku_kisyukubun
         kisyukubun.ShowDialog(Me)
+        kisyukubun.Dispose()
     End Sub
 
     Private Sub TextBox_kisyukubun1_Enter(sender As Object, e As EventArgs) Handles TextBox_kisyukubun1.Enter
@@ -621,6 +622,7 @@ Partial Public Class kisyu_touroku
             '行削除の確認
             Dim msgbox_gyousakujyo_kakunin As New msgbox_okcancel
             msgbox_gyousakujyo_kakunin.ShowDialog(Me)
+            msgbox_gyousakujyo_kakunin.Dispose()
 
             Select Case .msgbox_no
                 Case 1

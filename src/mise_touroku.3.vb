@@ -307,6 +307,7 @@ Partial Public Class mise_touroku
 
             Dim msgbox_okcancel As New msgbox_okcancel
             msgbox_okcancel.ShowDialog(Me)
+            msgbox_okcancel.Dispose()
 
             'MsgBoxの結果により処理を分岐
             Select Case .msgbox_no

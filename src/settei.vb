@@ -119,6 +119,7 @@ Public Class settei
             .msgbox_no = 0
             Dim msgbox_okcancel As New msgbox_okcancel
             msgbox_okcancel.ShowDialog(Me)
+            msgbox_okcancel.Dispose()
             ' msgbox_no is reset to 0 before the dialog opens. The file is written only when the
             ' dialog sets it to 1; any other value writes nothing.
             Select Case .msgbox_no
@@ -186,6 +187,7 @@ Public Class settei
             .msgbox_no = 0
             Dim msgbox_okcancel As New msgbox_okcancel
             msgbox_okcancel.ShowDialog(Me)
+            msgbox_okcancel.Dispose()
             Select Case .msgbox_no
                 Case 1
                     Call syushikubun_initial_set()
@@ -208,6 +210,7 @@ Public Class settei
             .msgbox_no = 0
             Dim msgbox_okcancel As New msgbox_okcancel
             msgbox_okcancel.ShowDialog(Me)
+            msgbox_okcancel.Dispose()
             Select Case .msgbox_no
                 Case 1
                     Call kisyukubun_initial_set()

@@ -112,18 +112,21 @@ Partial Public Class syushi_ichiran
         F = New syushi_ichiran_end_hiduke
         ' Modal, with this form as owner.
         F.ShowDialog(Me)
+        F.Dispose()
     End Sub
     Private Sub syushi_ichiran_start_hiduke_show()
         Dim F As syushi_ichiran_start_hiduke
 
         F = New syushi_ichiran_start_hiduke
         F.ShowDialog(Me)
+        F.Dispose()
     End Sub
     Private Sub syushi_syukei_syushikubun0_show()
         Dim F As syushi_ichiran_syushikubun
 
         F = New syushi_ichiran_syushikubun
         F.ShowDialog(Me)
+        F.Dispose()
 
     End Sub
 
@@ -169,6 +172,7 @@ Partial Public Class syushi_ichiran
 
         F = New syushi_ichiran_kashidama
         F.ShowDialog(Me)
+        F.Dispose()
     End Sub
 
     ''' <summary>
@@ -550,6 +554,7 @@ Partial Public Class syushi_ichiran
                 Dim F As New msgbox_okonly
 
                 F.ShowDialog(Me)
+                F.Dispose()
                 ' Focus returns to the start date so it can be corrected.
                 TextBox_start_hiduke.Select()
                 err_flg = 1

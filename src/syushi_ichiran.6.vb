@@ -360,6 +360,7 @@ Partial Public Class syushi_ichiran
                 .msgbox_no = 0
                 Dim msgbox_form1 As New msgbox_okonly
                 msgbox_form1.ShowDialog(Me)
+                msgbox_form1.Dispose()
             End With
         End If
 
@@ -414,6 +415,7 @@ Partial Public Class syushi_ichiran
                 .msgbox_no = 0
                 Dim msgbox_form1 As New msgbox_okonly
                 msgbox_form1.ShowDialog(Me)
+                msgbox_form1.Dispose()
             End With
         End If
 
@@ -476,6 +478,7 @@ Partial Public Class syushi_ichiran
                 .msgbox_no = 0
                 Dim msgbox_form1 As New msgbox_okonly
                 msgbox_form1.ShowDialog(Me)
+                msgbox_form1.Dispose()
             End With
         End If
 
@@ -560,6 +563,7 @@ Partial Public Class syushi_ichiran
         ' Modal with this form as owner; the call returns only after the dialog closes.
         Dim Win As New syushi_ichiran_kisyu()
         Win.ShowDialog(Me)
+        Win.Dispose()
 
     End Sub
     '機種入力枠でエンターキーを受け付けて選択画面表示----------------------------------------------------------------
@@ -592,6 +596,7 @@ Partial Public Class syushi_ichiran
 
         Dim Win As New syushi_ichiran_mise()        'mise form
         Win.ShowDialog(Me)                                                               '設定       
+        Win.Dispose()
 
     End Sub
 
@@ -620,6 +625,7 @@ Partial Public Class syushi_ichiran
 
         Dim Win As New syushi_ichiran_kisyukubun()
         Win.ShowDialog(Me)                                                               '設定       
+        Win.Dispose()
 
     End Sub
 
@@ -646,6 +652,7 @@ Partial Public Class syushi_ichiran
 
         Dim Win As New syushi_ichiran_daibangou()
         Win.ShowDialog(Me)                                                               '設定       
+        Win.Dispose()
 
     End Sub
 

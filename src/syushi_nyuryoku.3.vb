@@ -24,6 +24,7 @@ Partial Public Class syushi_nyuryoku
 
                 Dim msgbox_1 As New msgbox_okcancel
                 msgbox_1.ShowDialog(Me)
+                msgbox_1.Dispose()
                 Select Case msgbox_no
                     Case 1
                         file_save()
@@ -43,6 +44,7 @@ Partial Public Class syushi_nyuryoku
 
                 Dim msgbox_control As New msgbox_okcancel
                 msgbox_control.ShowDialog(Me)
+                msgbox_control.Dispose()
                 ' Only 2 cancels the close; 0 or any other value lets the form close.
                 Select Case msgbox_no
                     Case 1

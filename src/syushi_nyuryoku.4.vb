@@ -262,6 +262,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             ElseIf ex.HResult = -2147024864 Then
                 msgbox_title = My.Resources.title_msg & My.Resources.syushi_nyuryoku_title_msg
                 msgbox_msg = "店データは使用しています。" & vbCrLf & "他のプログラムを終了してください。"
@@ -271,6 +272,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             Else
                 MsgBox(ex.Message)
             End If
@@ -299,6 +301,7 @@ Partial Public Class syushi_nyuryoku
             msgbox_height = 150
             Dim newmsg As msgbox_okonly = New msgbox_okonly
             newmsg.ShowDialog(Me)
+            newmsg.Dispose()
         End Try
 
     End Sub
@@ -349,6 +352,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             ElseIf ex.HResult = -2147024864 Then
                 msgbox_title = My.Resources.title_msg & My.Resources.syushi_nyuryoku_title_msg
                 msgbox_msg = "機種データは使用しています。" & vbCrLf & "他のプログラムを終了してください。"
@@ -358,6 +362,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             Else
                 MsgBox(ex.Message)
             End If
@@ -380,6 +385,7 @@ Partial Public Class syushi_nyuryoku
             msgbox_height = 150
             Dim newmsg As msgbox_okonly = New msgbox_okonly
             newmsg.ShowDialog(Me)
+            newmsg.Dispose()
         End Try
     End Sub
 
@@ -427,6 +433,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             ElseIf ex.HResult = -2147024864 Then
                 msgbox_title = My.Resources.title_msg & My.Resources.syushi_nyuryoku_title_msg
                 msgbox_msg = "コントロールデータは使用しています。" & vbCrLf & "他のプログラムを終了してください。"
@@ -436,6 +443,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             Else
                 MsgBox(ex.Message & ex.HResult.ToString)
             End If
@@ -457,6 +465,7 @@ Partial Public Class syushi_nyuryoku
             msgbox_height = 150
             Dim newmsg As msgbox_okonly = New msgbox_okonly
             newmsg.ShowDialog(Me)
+            newmsg.Dispose()
         End Try
         ' Blank or missing values read as 0, so hyouji_pointer can be 0 here.
         hyouji_pointer = Val(table_control(1))
@@ -497,6 +506,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             ElseIf ex.HResult = -2147024864 Then
                 msgbox_title = My.Resources.title_msg & My.Resources.syushi_nyuryoku_title_msg
                 msgbox_msg = "収支データは使用しています。" & vbCrLf & "他のプログラムを終了してください。"
@@ -506,6 +516,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             Else
                 MsgBox(ex.Message)
             End If
@@ -528,6 +539,7 @@ Partial Public Class syushi_nyuryoku
             msgbox_height = 150
             Dim newmsg As msgbox_okonly = New msgbox_okonly
             newmsg.ShowDialog(Me)
+            newmsg.Dispose()
         End Try
     End Sub
 
@@ -576,6 +588,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim newmsg As msgbox_okonly = New msgbox_okonly
                 newmsg.ShowDialog(Me)
+                newmsg.Dispose()
             Else
                 MsgBox(ex.Message)
             End If

@@ -91,6 +91,7 @@ Partial Public Class syushi_nyuryoku
         ' ShowDialog with this form as owner blocks until the picker closes.
         Dim myForm1 As New syushi_nyuryoku_hiduke() '新しいインスタンスを作成する
         myForm1.ShowDialog(Me)
+        myForm1.Dispose()
 
     End Sub
     ''' <summary>
@@ -291,6 +292,7 @@ Partial Public Class syushi_nyuryoku
         End If
         Dim myForm1 As New syushi_nyuryoku_syushikubun() '新しいインスタンスを作成する
         myForm1.ShowDialog(Me)
+        myForm1.Dispose()
     End Sub
     ''' <summary>
     ''' Category default on Enter. If the row's column 7 reads 0 (empty, non-numeric or "0"), it
@@ -422,6 +424,7 @@ Partial Public Class syushi_nyuryoku
         End If
         Dim myForm1 As New syushi_nyuryoku_mise() '新しいインスタンスを作成する
         myForm1.ShowDialog(Me)
+        myForm1.Dispose()
 
     End Sub
     ''' <summary>
@@ -548,6 +551,7 @@ Partial Public Class syushi_nyuryoku
         End If
         Dim myForm1 As New syushi_nyuryoku_kisyu() '新しいインスタンスを作成する
         myForm1.ShowDialog(Me)
+        myForm1.Dispose()
     End Sub
 
     ''' <summary>
@@ -764,6 +768,7 @@ Partial Public Class syushi_nyuryoku
             msgbox_height = 150
             Dim myForm1 As New msgbox_okonly() '新しいインスタンスを作成する
             myForm1.ShowDialog(Me)
+            myForm1.Dispose()
             input_err_flg = 1
             ' Put back the text from Enter, not the table value.
             textbox_shisyutsu(line_y).Text = wrk_input_shisyutsu
@@ -887,6 +892,7 @@ Partial Public Class syushi_nyuryoku
             msgbox_height = 150
             Dim myForm1 As New msgbox_okonly() '新しいインスタンスを作成する
             myForm1.ShowDialog(Me)
+            myForm1.Dispose()
             input_err_flg = 1
             textbox_syunyu(line_y).Text = wrk_input_syunyu
             textbox_syunyu(line_y).Select()

@@ -105,6 +105,7 @@ Partial Public Class syushi_nyuryoku
         Else
             Dim syushi_nyuryoku_daibangou_instance As New syushi_nyuryoku_daibangou
             syushi_nyuryoku_daibangou_instance.ShowDialog(Me)
+            syushi_nyuryoku_daibangou_instance.Dispose()
         End If
     End Sub
     Private Sub TextBox_daibangou_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -144,6 +145,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim msgbox_okonly_instance As New msgbox_okonly
                 msgbox_okonly_instance.ShowDialog(Me)
+                msgbox_okonly_instance.Dispose()
                 ' The box gets its previous text back and regains focus. The table keeps its
                 ' previous machine number.
                 input_err_flg = 1
@@ -246,6 +248,7 @@ Partial Public Class syushi_nyuryoku
         Else
             Dim syushi_nyuryoku_kadoujikan_jikan_instance As New syushi_nyuryoku_kadoujikan_jikan
             syushi_nyuryoku_kadoujikan_jikan_instance.ShowDialog(Me)
+            syushi_nyuryoku_kadoujikan_jikan_instance.Dispose()
         End If
     End Sub
     Private Sub TextBox_kadoujikan_jikan_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -339,6 +342,7 @@ Partial Public Class syushi_nyuryoku
         Else
             Dim syushi_nyuryoku_kadoujikan_fun_instance As New syushi_nyuryoku_kadoujikan_fun
             syushi_nyuryoku_kadoujikan_fun_instance.ShowDialog(Me)
+            syushi_nyuryoku_kadoujikan_fun_instance.Dispose()
         End If
     End Sub
     Private Sub TextBox_kadoujikan_fun_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -357,6 +361,7 @@ Partial Public Class syushi_nyuryoku
         Else
             Dim syushi_nyuryoku_bikou_instance As New syushi_nyuryoku_bikou
             syushi_nyuryoku_bikou_instance.ShowDialog(Me)
+            syushi_nyuryoku_bikou_instance.Dispose()
         End If
     End Sub
     Private Sub TextBox_bikou1_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_bikou1.Enter
@@ -646,6 +651,7 @@ Partial Public Class syushi_nyuryoku
             msgbox_no = 0
             Dim msgbox_okcancel_instance As New msgbox_okcancel
             msgbox_okcancel_instance.ShowDialog(Me)
+            msgbox_okcancel_instance.Dispose()
             Select Case msgbox_no
                 Case 0
                 Case 1
@@ -770,6 +776,7 @@ Partial Public Class syushi_nyuryoku
 
             Dim syushi_nyuryoku_kashidama_instance As New syushi_nyuryoku_kashidama
             syushi_nyuryoku_kashidama_instance.ShowDialog(Me)
+            syushi_nyuryoku_kashidama_instance.Dispose()
         End If
     End Sub
     Private Sub textbox_kashidama_leave(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -793,6 +800,7 @@ Partial Public Class syushi_nyuryoku
                 msgbox_height = 150
                 Dim msgbox_okonly_instance As New msgbox_okonly
                 msgbox_okonly_instance.ShowDialog(Me)
+                msgbox_okonly_instance.Dispose()
                 input_err_flg = 1
                 textbox_kashidama(line_y).Text = wrk_input_kashidama
                 textbox_kashidama(line_y).Select()
@@ -810,6 +818,7 @@ Partial Public Class syushi_nyuryoku
                     msgbox_height = 150
                     Dim msgbox_okonly_instance As New msgbox_okonly
                     msgbox_okonly_instance.ShowDialog(Me)
+                    msgbox_okonly_instance.Dispose()
                     input_err_flg = 1
                     textbox_kashidama(line_y).Text = wrk_input_kashidama
                     textbox_kashidama(line_y).Select()

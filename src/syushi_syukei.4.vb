@@ -467,6 +467,7 @@ Partial Public Class syushi_syukei
             End With
             Dim form As New msgbox_okonly
             form.ShowDialog(Me)
+            form.Dispose()
         End If
     End Sub
 

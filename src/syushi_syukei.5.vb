@@ -415,6 +415,7 @@ Partial Public Class syushi_syukei
             End With
             Dim msgbox_dialog As New msgbox_okonly
             msgbox_dialog.ShowDialog(Me)
+            msgbox_dialog.Dispose()
         End If
 
     End Sub
@@ -565,6 +566,7 @@ Partial Public Class syushi_syukei
             End With
             Dim msgbox_dialog As New msgbox_okonly
             msgbox_dialog.ShowDialog(Me)
+            msgbox_dialog.Dispose()
         End If
 
     End Sub
@@ -648,6 +650,7 @@ Partial Public Class syushi_syukei
             End With
             Dim msgbox_dialog As New msgbox_okonly
             msgbox_dialog.ShowDialog(Me)
+            msgbox_dialog.Dispose()
             ' Focus goes back to the start date so the user can correct the range.
             TextBox_start_hiduke.Select()
             err_flg = 1

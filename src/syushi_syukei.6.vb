@@ -82,6 +82,7 @@ Partial Public Class syushi_syukei
         ' The picker is modal and is created anew on each call. This handler does not return until
         ' it closes.
         syukei_start_form.ShowDialog(Me)
+        syukei_start_form.Dispose()
     End Sub
 
     ' マウスダブルクリックで起動します。
@@ -116,6 +117,7 @@ Partial Public Class syushi_syukei
 
         ' このフォームを親として指定して表示する。
         syushi_syukei_end_hiduke_form.ShowDialog(Me)
+        syushi_syukei_end_hiduke_form.Dispose()
     End Sub
 
     ' マウスダブルクリックで起動指定をする。
@@ -147,6 +149,7 @@ Partial Public Class syushi_syukei
     Private Sub syushi_syukei_syushikubun_show()
         Dim syushi_syukei_syushikubun_form As New syushi_syukei_syushikubun
         syushi_syukei_syushikubun_form.ShowDialog(Me)
+        syushi_syukei_syushikubun_form.Dispose()
     End Sub
 
     ' Enterキーで起動します。
@@ -327,6 +330,7 @@ Partial Public Class syushi_syukei
 
         ' このフォームを親として指定して表示する。
         syukei_kashidama_form.ShowDialog(Me)
+        syukei_kashidama_form.Dispose()
     End Sub
 
     ' Enterキーで起動します。

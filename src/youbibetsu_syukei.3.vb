@@ -333,6 +333,7 @@ Partial Public Class youbibetsu_syukei
             End With
             Dim msgbox_okonly As New msgbox_okonly
             msgbox_okonly.ShowDialog(Me)
+            msgbox_okonly.Dispose()
         End If
 
     End Sub
@@ -634,6 +635,7 @@ Partial Public Class youbibetsu_syukei
         Dim wrk_youbibetsu_syukei_syushikubun As New youbibetsu_syukei_syushikubun
         ' ShowDialog(Me) blocks this form until the picker closes.
         wrk_youbibetsu_syukei_syushikubun.ShowDialog(Me)
+        wrk_youbibetsu_syukei_syushikubun.Dispose()
 
     End Sub
 
@@ -676,6 +678,7 @@ Partial Public Class youbibetsu_syukei
 
         Dim wrk_youbibetsu_syukei_kisyu As New youbibetsu_syukei_kisyu
         wrk_youbibetsu_syukei_kisyu.ShowDialog(Me)
+        wrk_youbibetsu_syukei_kisyu.Dispose()
 
     End Sub
 
@@ -715,6 +718,7 @@ Partial Public Class youbibetsu_syukei
 
         Dim wrk_youbibetsu_syukei_mise As New youbibetsu_syukei_mise
         wrk_youbibetsu_syukei_mise.ShowDialog(Me)
+        wrk_youbibetsu_syukei_mise.Dispose()
 
     End Sub
 
@@ -754,6 +758,7 @@ Partial Public Class youbibetsu_syukei
 
         Dim wrk_youbibetsu_syukei_kisyukubun As New youbibetsu_syukei_kisyukubun
         wrk_youbibetsu_syukei_kisyukubun.ShowDialog(Me)
+        wrk_youbibetsu_syukei_kisyukubun.Dispose()
 
     End Sub
 
