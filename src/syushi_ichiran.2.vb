@@ -23,6 +23,10 @@ Partial Public Class syushi_ichiran
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                graph_syukei_kankin2.Dispose()
+                graph_syukei_kankin1.Dispose()
+            End If
         Finally
             ' Runs in Finally so the base form is disposed even if components.Dispose throws.
             MyBase.Dispose(disposing)

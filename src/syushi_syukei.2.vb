@@ -25,6 +25,11 @@ Partial Public Class syushi_syukei
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                graph_syukei2.Dispose()
+                graph_syukei1.Dispose()
+                font_10.Dispose()
+            End If
         Finally
             ' Runs in Finally so base cleanup happens even if components.Dispose throws.
             MyBase.Dispose(disposing)

@@ -125,6 +125,11 @@ Partial Public Class youbibetsu_syukei
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            If disposing Then
+                graph_syukei2.Dispose()
+                graph_syukei1.Dispose()
+                font_10.Dispose()
+            End If
         Finally
             ' Placed in Finally so the base form is still disposed even if disposing components
             ' throws.
