@@ -260,6 +260,7 @@ Partial Public Class hibetsu_syukei
         For i = 1 To 20
             graph_syukei2.DrawLine(dash, i * 10, 0, i * 10, (21 * 21) - 1)
         Next
+        dash.Dispose()
 
         ' Solid lines at x 50, 100 and 150, halfway out on each side and at the axis.
         For i = 1 To 3
