@@ -115,6 +115,7 @@ Public Class syushi_syukei_syushikubun
         ' read at load.
         Dim myForm As syushi_syukei = syushi_syukei
 
+        If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 9) = "" Then Exit Sub
         ' These colours match the ForeColor the designer gives rows 2 and 3.
         Select Case line_y
             Case 2

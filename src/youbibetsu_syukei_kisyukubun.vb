@@ -71,6 +71,7 @@ Public Class youbibetsu_syukei_kisyukubun
     End Sub
 
     Private Sub kisyukubun_sentaku()
+        If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 19) = "" Then Exit Sub
         ' These colours match the designer ForeColor of boxes 2 and 3, so the summary field shows
         ' the chosen category in the same colour.
         Select Case line_y
