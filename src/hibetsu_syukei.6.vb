@@ -104,7 +104,7 @@ Partial Public Class hibetsu_syukei
         Dim dlg As hibetsu_syukei_start_hiduke
 
         dlg = New hibetsu_syukei_start_hiduke
-        dlg.ShowDialog(CType(Me, IWin32Window))
+        dlg.ShowDialog(Me)
         dlg.Dispose()
     End Sub
 
@@ -112,7 +112,7 @@ Partial Public Class hibetsu_syukei
         Dim dlg As hibetsu_syukei_end_hiduke
 
         dlg = New hibetsu_syukei_end_hiduke
-        dlg.ShowDialog(CType(Me, IWin32Window))
+        dlg.ShowDialog(Me)
         dlg.Dispose()
     End Sub
     Private Sub TextBox_end_hiduke_Enter(sender As Object, e As EventArgs) Handles TextBox_end_hiduke.Enter
@@ -157,7 +157,7 @@ Partial Public Class hibetsu_syukei
             End With
             Dim dlg As msgbox_okonly
             dlg = New msgbox_okonly
-            dlg.ShowDialog(CType(Me, IWin32Window))
+            dlg.ShowDialog(Me)
             dlg.Dispose()
             ' Focus goes back to the start date box, and its Enter handler shows the prompt and
             ' the pink background again.
