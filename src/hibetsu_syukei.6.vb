@@ -86,13 +86,13 @@ Partial Public Class hibetsu_syukei
     End Sub
 
     Private Sub TextBox_start_hiduke_doubleClick(sender As Object, e As EventArgs) Handles TextBox_start_hiduke.DoubleClick
-        syushi_syukei_start_hiduke_show()
+        hibetsu_syukei_start_hiduke_show()
     End Sub
 
     Private Sub TextBox_start_hiduke_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_start_hiduke.KeyPress
         ' Pressing Enter opens the same modal date picker as a double-click.
         If e.KeyChar = vbCr Then
-            syushi_syukei_start_hiduke_show()
+            hibetsu_syukei_start_hiduke_show()
         End If
     End Sub
 
@@ -100,7 +100,7 @@ Partial Public Class hibetsu_syukei
         TextBox_start_hiduke.BackColor = SystemColors.Window
     End Sub
 
-    Private Sub syushi_syukei_start_hiduke_show()
+    Private Sub hibetsu_syukei_start_hiduke_show()
         Dim dlg As hibetsu_syukei_start_hiduke
 
         dlg = New hibetsu_syukei_start_hiduke
@@ -108,7 +108,7 @@ Partial Public Class hibetsu_syukei
         dlg.Dispose()
     End Sub
 
-    Private Sub syushi_syukei_end_hiduke_show()
+    Private Sub hibetsu_syukei_end_hiduke_show()
         Dim dlg As hibetsu_syukei_end_hiduke
 
         dlg = New hibetsu_syukei_end_hiduke
@@ -121,12 +121,12 @@ Partial Public Class hibetsu_syukei
     End Sub
 
     Private Sub TextBox_end_hiduke_doubleClick(sender As Object, e As EventArgs) Handles TextBox_end_hiduke.DoubleClick
-        syushi_syukei_end_hiduke_show()
+        hibetsu_syukei_end_hiduke_show()
     End Sub
 
     Private Sub TextBox_end_hiduke_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_end_hiduke.KeyPress
         If e.KeyChar = vbCr Then
-            syushi_syukei_end_hiduke_show()
+            hibetsu_syukei_end_hiduke_show()
         End If
     End Sub
 

@@ -207,32 +207,32 @@ Partial Public Class youbibetsu_syukei
     End Sub
     Private Sub TextBox_start_hiduke_doubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_start_hiduke.DoubleClick
         ''ダブルクリックで対応した処理に飛ぶ
-        syushi_syukei_start_hiduke_show()
+        youbibetsu_syukei_start_hiduke_show()
     End Sub
     Private Sub TextBox_start_hiduke_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_start_hiduke.KeyPress
         ''キーを押して対応した処理に飛ぶ
         Select Case e.KeyChar
             Case CChar(vbCr)
-                syushi_syukei_start_hiduke_show()
+                youbibetsu_syukei_start_hiduke_show()
         End Select
     End Sub
     Private Sub TextBox_start_hiduke_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_start_hiduke.Leave
         ''フォーカスを失った時の色
         TextBox_start_hiduke.BackColor = SystemColors.Window
     End Sub
-    Private Sub syushi_syukei_start_hiduke_show()
+    Private Sub youbibetsu_syukei_start_hiduke_show()
         ''開始日カレンダーを表示する
         Dim syukei_start As New youbibetsu_syukei_start_hiduke
         ''開始日カレンダーを表示してる間は親をロック
         syukei_start.ShowDialog(Me)
         syukei_start.Dispose()
     End Sub
-    Private Sub syushi_syukei_end_hiduke_show()
+    Private Sub youbibetsu_syukei_end_hiduke_show()
         ''収支入力初期値検索終了日閲覧フォームを表示する
-        Dim syushi_syukei_end As New youbibetsu_syukei_end_hiduke
+        Dim syukei_end As New youbibetsu_syukei_end_hiduke
         ''検索終了日選択フォームを表示してる間は親をロック
-        syushi_syukei_end.ShowDialog(Me)
-        syushi_syukei_end.Dispose()
+        syukei_end.ShowDialog(Me)
+        syukei_end.Dispose()
     End Sub
 
     Private Sub TextBox_end_hiduke_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_end_hiduke.Enter
@@ -242,12 +242,12 @@ Partial Public Class youbibetsu_syukei
     End Sub
     Private Sub TextBox_end_hiduke_doubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_end_hiduke.DoubleClick
         ''ダブルクリックで対応した処理に飛ぶ
-        syushi_syukei_end_hiduke_show()
+        youbibetsu_syukei_end_hiduke_show()
     End Sub
     Private Sub TextBox_end_hiduke_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_end_hiduke.KeyPress
         Select Case e.KeyChar
             Case CChar(vbCr)
-                syushi_syukei_end_hiduke_show()
+                youbibetsu_syukei_end_hiduke_show()
         End Select
     End Sub
     Private Sub TextBox_end_hiduke_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_end_hiduke.Leave
