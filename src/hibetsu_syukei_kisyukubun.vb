@@ -121,7 +121,7 @@ Public Class hibetsu_syukei_kisyukubun
 
         ' Row 1 always closes the list, since it has no table_control entry to check.
         If (line_y - 1) = 0 Then
-            hibetsu_syukei.kisyukubun_bangou = (line_y - 1).ToString("0")
+            hibetsu_syukei.kisyukubun_bangou = line_y - 1
             hibetsu_syukei.TextBox_kisyukubun.Text = "全件"
             Me.Close()
             Exit Sub
@@ -130,7 +130,7 @@ Public Class hibetsu_syukei_kisyukubun
         ' An empty entry is not accepted, and the list stays open.
         If syushi_nyuryoku.table_control(line_y + 19) = "" Then
         Else
-            hibetsu_syukei.kisyukubun_bangou = (line_y - 1).ToString("0")
+            hibetsu_syukei.kisyukubun_bangou = line_y - 1
             hibetsu_syukei.TextBox_kisyukubun.Text = syushi_nyuryoku.table_control(line_y + 19)
             Me.Close()
             Exit Sub

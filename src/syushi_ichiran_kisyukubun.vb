@@ -92,7 +92,7 @@ Public Class syushi_ichiran_kisyukubun
 
 
         If line_y - 1 = 0 Then
-            syushi_ichiran.kisyukubun_bangou = CInt((line_y - 1).ToString("0"))      '小数点以下削除
+            syushi_ichiran.kisyukubun_bangou = line_y - 1
 
             syushi_ichiran.TextBox_kisyukubun0.Text = "全件"
             Me.Close()
@@ -102,7 +102,7 @@ Public Class syushi_ichiran_kisyukubun
         ' A row with no configured name is ignored and the picker stays open.
         If syushi_nyuryoku.table_control(line_y + 19) = "" Then
         Else
-            syushi_ichiran.kisyukubun_bangou = CInt((line_y - 1).ToString("0"))      '小数点以下削除
+            syushi_ichiran.kisyukubun_bangou = line_y - 1
 
             syushi_ichiran.TextBox_kisyukubun0.Text = syushi_nyuryoku.table_control(line_y + 19)
             Me.Close()

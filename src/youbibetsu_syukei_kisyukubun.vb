@@ -84,13 +84,13 @@ Public Class youbibetsu_syukei_kisyukubun
         End Select
 
         If line_y - 1 = 0 Then
-            youbibetsu_syukei.kisyukubun_bangou = (line_y - 1).ToString("0")
+            youbibetsu_syukei.kisyukubun_bangou = line_y - 1
             youbibetsu_syukei.TextBox_kisyukubun.Text = "全件"
             Me.Close()
         Else
             ' A box with an empty name is not a valid choice, so the picker stays open.
             If syushi_nyuryoku.table_control(line_y + 19) <> "" Then
-                youbibetsu_syukei.kisyukubun_bangou = (line_y - 1).ToString("0")
+                youbibetsu_syukei.kisyukubun_bangou = line_y - 1
                 youbibetsu_syukei.TextBox_kisyukubun.Text = syushi_nyuryoku.table_control(line_y + 19)
                 Me.Close()
             End If
