@@ -23,18 +23,18 @@ Partial Public Class syushi_nyuryoku
     End Sub
     Public Sub syushi_keisan()
 
-        Dim thz As Integer
+        Dim row As Integer
 
-        For thz = 1 To 20
-            If (hyouji_pointer + thz - 1) <= syushi_kensu_max Then
+        For row = 1 To 20
+            If (hyouji_pointer + row - 1) <= syushi_kensu_max Then
                 ' Only rows flagged complete get their text box written.
-                If Val(table_syushi(hyouji_pointer + thz - 1, 2)) = 0 Then
-                    textbox_syushi(thz).Text = ""
+                If Val(table_syushi(hyouji_pointer + row - 1, 2)) = 0 Then
+                    textbox_syushi(row).Text = ""
                     Dim syushi_suji As Integer
                     ' Balance is column 18 minus column 17. For example, 18 = "5000" and 17 =
                     ' "3000" gives 2000.
-                    syushi_suji = Val(table_syushi(thz + hyouji_pointer - 1, 18)) - Val(table_syushi(thz + hyouji_pointer - 1, 17))
-                    textbox_syushi(thz).Text = syushi_suji.ToString("0")
+                    syushi_suji = Val(table_syushi(row + hyouji_pointer - 1, 18)) - Val(table_syushi(row + hyouji_pointer - 1, 17))
+                    textbox_syushi(row).Text = syushi_suji.ToString("0")
 
                 End If
             End If
@@ -47,13 +47,11 @@ Partial Public Class syushi_nyuryoku
 
 
     Public Sub syushi_kensu_set()
-        Dim rammax As Integer
         syushi_kensu = 0
 
-        rammax = syushi_kensu_max
         ' Counts complete rows across the whole table, not just the visible page.
-        For ramcha2 = 1 To rammax
-            If Val(table_syushi(ramcha2, 2)) = 0 Then
+        For i = 1 To syushi_kensu_max
+            If Val(table_syushi(i, 2)) = 0 Then
                 syushi_kensu = syushi_kensu + 1
 
             End If
@@ -66,17 +64,15 @@ Partial Public Class syushi_nyuryoku
 
     Public Sub syushi_vs_set()
 
-        Dim romax As Integer
 
         syushi_kensu_vs = 0
-        romax = syushi_kensu_max
 
-        For rame = romax To 1 Step -1
-            If Val(table_syushi(rame, 2)) = 0 Then
-                syushi_kensu_vs = rame
+        For i = syushi_kensu_max To 1 Step -1
+            If Val(table_syushi(i, 2)) = 0 Then
+                syushi_kensu_vs = i
                 ' Setting the counter to 1 ends the loop after this pass, so only the highest
                 ' complete row is kept.
-                rame = 1
+                i = 1
             End If
         Next
 
@@ -99,20 +95,18 @@ Partial Public Class syushi_nyuryoku
 
     Public Sub syokika_syushi()
 
-        Dim rame As Integer
-        Dim ramcha As Integer
-        Dim romax As Integer
+        Dim i As Integer
+        Dim j As Integer
 
 
-        romax = syushi_kensu_max
 
-        For rame = 1 To romax
-            For ramcha = 1 To 100
-                table_syushi(rame, ramcha) = ""
+        For i = 1 To syushi_kensu_max
+            For j = 1 To 100
+                table_syushi(i, j) = ""
             Next
-            table_syushi(rame, 1) = rame.ToString("0")
+            table_syushi(i, 1) = i.ToString("0")
             ' New rows start as incomplete until yukou_gyoucheck passes them.
-            table_syushi(rame, 2) = "1"
+            table_syushi(i, 2) = "1"
         Next
 
     End Sub
@@ -120,41 +114,41 @@ Partial Public Class syushi_nyuryoku
 
     Public Sub syokika_kisyu()
 
-        Dim rame As Integer
-        Dim ramcha As Integer
+        Dim i As Integer
+        Dim j As Integer
 
 
         ' Rows 0 to 1000 and columns 1 to 100 are written, so the table must be at least that
         ' size.
-        For rame = 0 To 1000
-            For ramcha = 1 To 100
-                table_kisyu(rame, ramcha) = ""
+        For i = 0 To 1000
+            For j = 1 To 100
+                table_kisyu(i, j) = ""
 
             Next
-            table_kisyu(rame, 1) = rame.ToString("0")
-            table_kisyu(rame, 54) = "1"
+            table_kisyu(i, 1) = i.ToString("0")
+            table_kisyu(i, 54) = "1"
 
-            table_kisyu(rame, 55) = "0"
+            table_kisyu(i, 55) = "0"
 
             ' Copies the default name from table_control(3), so syokika_control has to run first.
-            table_kisyu(rame, 70) = table_control(3)
+            table_kisyu(i, 70) = table_control(3)
         Next
 
 
     End Sub
 
     Public Sub syokika_mise()
-        Dim rame As Integer
-        Dim ramcha As Integer
+        Dim i As Integer
+        Dim j As Integer
 
 
-        For rame = 0 To 1000
-            For ramcha = 1 To 100
-                table_mise(rame, ramcha) = ""
+        For i = 0 To 1000
+            For j = 1 To 100
+                table_mise(i, j) = ""
 
             Next
-            table_mise(rame, 1) = rame.ToString("0")
-            table_mise(rame, 54) = "1"
+            table_mise(i, 1) = i.ToString("0")
+            table_mise(i, 54) = "1"
 
         Next
 
@@ -164,12 +158,12 @@ Partial Public Class syushi_nyuryoku
 
     Public Sub syokika_control()
 
-        Dim rame2 As Integer
+        Dim i As Integer
 
 
-        For rame2 = 1 To 100
+        For i = 1 To 100
 
-            table_control(rame2) = ""
+            table_control(i) = ""
 
 
         Next
@@ -189,38 +183,36 @@ Partial Public Class syushi_nyuryoku
 
     Public Sub syokika_kakuritsu()
 
-        Dim rame As Integer
-        Dim ramcha As Integer
-        Dim romax As Integer
+        Dim i As Integer
+        Dim j As Integer
 
-        romax = kakuritsu_kensu_max
 
-        For rame = 1 To romax
-            For ramcha = 1 To 100
-                table_kakuritsu(rame, ramcha) = ""
+        For i = 1 To kakuritsu_kensu_max
+            For j = 1 To 100
+                table_kakuritsu(i, j) = ""
             Next
-            table_kakuritsu(rame, 1) = rame.ToString("0")
-            table_kakuritsu(rame, 10) = "1"
+            table_kakuritsu(i, 1) = i.ToString("0")
+            table_kakuritsu(i, 10) = "1"
 
         Next
 
     End Sub
 
     Private Sub Timer_image_Tick(sender As Object, e As EventArgs) Handles Timer_image.Tick
-        Dim rame As Integer
-        Dim ramcha As Integer
+        Dim row As Integer
+        Dim i As Integer
 
-        For rame = 1 To 20
-            ramcha = rame + hyouji_pointer - 1
-            If ramcha <= syushi_kensu_max Then
-                picturebox_haibi(rame).Visible = True
-                If Val(table_syushi(ramcha, 2)) = 0 Then
-                    picturebox_haibi(rame).Image = My.Resources.hibiscus_icon_002_kakou_mini
+        For row = 1 To 20
+            i = row + hyouji_pointer - 1
+            If i <= syushi_kensu_max Then
+                picturebox_haibi(row).Visible = True
+                If Val(table_syushi(i, 2)) = 0 Then
+                    picturebox_haibi(row).Image = My.Resources.hibiscus_icon_002_kakou_mini
                 Else
-                    picturebox_haibi(rame).Image = My.Resources.hibiscus_icon_002_kakou_mini2
+                    picturebox_haibi(row).Image = My.Resources.hibiscus_icon_002_kakou_mini2
                 End If
             Else
-                picturebox_haibi(rame).Visible = False
+                picturebox_haibi(row).Visible = False
             End If
         Next
 
