@@ -137,7 +137,6 @@ Partial Public Class hibetsu_syukei
     Private Sub graph_hyouji(ByRef loop_syushi As Integer, ByRef graph_rate As Integer)
         ' Draws one row's bars and its piece of the running-total line. Yen become pixels as yen /
         ' 100 / graph_rate, around a centre axis at x = 100.
-        Dim i As Integer
         Dim plus_y As Integer
         Dim length As Integer
         Dim x As Integer
@@ -201,7 +200,6 @@ Partial Public Class hibetsu_syukei
 
     'グラフの合計表示
     Private Sub graph_goukei_hyouji(ByRef graph_rate As Integer)
-        Dim i As Integer
         Dim plus_y As Integer
         Dim length As Integer
         Dim x As Integer
@@ -282,10 +280,8 @@ Partial Public Class hibetsu_syukei
         ' Draws up to 20 daily rows starting after syukei_hyouji_cnt and clears rows past
         ' syukei_cnt, then draws the totals and the chart.
         Dim msg As String
-        Dim syushi_syukei_hibetsu_syukei_cnt As Integer
         Dim syushi_NTH_hibetsu_syukei_cnt As Integer
         Dim graph_rate As Integer
-        Dim hiduke As String
         Dim nen As Integer    '年
         Dim tuki As Integer   '月
         Dim hi As Integer     '日
@@ -379,7 +375,6 @@ Partial Public Class hibetsu_syukei
         Dim first_time As Integer
         Dim kijun_hiduke As Integer
         Dim kensu As Integer
-        Dim syushi_NTH_tsukibetsu_syukei_cnt As Integer
 
         Label_msg.Text = "月別集計中"
         Label_msg.Refresh()
@@ -501,7 +496,6 @@ Partial Public Class hibetsu_syukei
         '日付順にならんだtmp_table_syukeiを作成
         Dim tmp_table_syukei(1000, 6) As Long
         Dim point As Integer
-        Dim new_point As Integer
 
         point = 0
         row_pointer = 0
@@ -564,7 +558,6 @@ Partial Public Class hibetsu_syukei
     '集計（月別)　表示
     Private Sub syushi_syukei_tsukibetsu_hyouji()
         Dim msg As String
-        Dim syushi_syukei_hibetsu_syukei_cnt As Integer
         Dim syushi_NTH_tsukibetsu_hyouji_cnt As Integer
         Dim graph_rate As Integer
         Dim tuki As Integer
@@ -604,7 +597,6 @@ Partial Public Class hibetsu_syukei
         'グラフ集計処理
         Call graph_goukei_hyouji(graph_rate)
 
-        Dim point_x0, point_y0, point_x1, point_y1 As Integer
         ' Redraws the centre axis over the bars so it stays visible through them.
         graph_syukei2.DrawLine(Pens.Blue, 100, (0), 100, 441)
 

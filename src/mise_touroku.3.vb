@@ -286,7 +286,6 @@ Partial Public Class mise_touroku
         With syushi_nyuryoku
 
             Dim mise_bangou As Integer
-            Dim n As Integer
 
             ' Screen rows are numbered 1 to 20 from the scroll position. For example, with
             ' mise_hyouji_pointer 21 and line_y 3, this is hall 23.

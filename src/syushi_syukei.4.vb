@@ -346,7 +346,6 @@ Partial Public Class syushi_syukei
 
         Dim syukei_iti As Integer
         Dim wrk_syukei_iti As Integer
-        Dim taisyou_flg As Integer
         Dim count As Integer
         Dim hiduke_tmp As Integer
         Dim syuryou_okisu As Integer
