@@ -7,7 +7,7 @@ Partial Public Class syushi_nyuryoku
         If gyou <= syushi_kensu_max Then
             ' Val of an empty string is 0, so an empty rate and a zero rate are both replaced by
             ' the previous record's rate. Record 1 has no predecessor and is left as is.
-            If CDbl(Val(table_syushi(gyou, 19))) = 0 Then
+            If Val(table_syushi(gyou, 19)) = 0 Then
                 If gyou <> 1 Then table_syushi(gyou, 19) = table_syushi(gyou - 1, 19)
             End If
             syushi_hyouji()
@@ -15,51 +15,51 @@ Partial Public Class syushi_nyuryoku
     End Sub
 
     Private Sub syushi_block_set()
-        Dim sen As Integer
-        Dim nen_hold As Integer
-        Dim hi_hold As Integer
-        Dim syusi_hold As Integer
-        Dim kiso_hold As Integer
+        Dim block_flg As Integer
+        Dim hiduke_hold As Integer
+        Dim daibangou_hold As Integer
+        Dim mise_hold As Integer
+        Dim kisyu_hold As Integer
         Dim gyou As Integer
 
-        sen = 0 : nen_hold = 0 : hi_hold = 0 : syusi_hold = 0 : kiso_hold = 0
+        block_flg = 0 : hiduke_hold = 0 : daibangou_hold = 0 : mise_hold = 0 : kisyu_hold = 0
         For gyou = 1 To syushi_kensu_max
             syushi_block(gyou) = 0
             ' Only records whose column 2 is zero get a block. Skipped records keep block 0 and do
             ' not update the held key, so a run of equal keys continues across them.
             If Val(table_syushi(gyou, 2)) = 0 Then
-                Dim tuki As Integer
-                Dim syusi As Integer
-                Dim kiso As Integer
-                Dim hiduke As Integer
+                Dim hiduke_suuti As Integer
+                Dim mise As Integer
+                Dim kisyu As Integer
+                Dim daibangou As Integer
                 Dim block_change As Integer
                 ' Columns 3, 4 and 5 form one number, e.g. 1, 2, 3 gives 10203. CInt throws
                 ' OverflowException if the result exceeds Integer range.
-                tuki = CInt(Val(table_syushi(gyou, 3)) * 10000 + Val(table_syushi(gyou, 4)) * 100 + Val(table_syushi(gyou, 5)))
-                syusi = CInt(Val(table_syushi(gyou, 8)))
-                kiso = CInt(Val(table_syushi(gyou, 9)))
-                hiduke = CInt(Val(table_syushi(gyou, 10)))
+                hiduke_suuti = CInt(Val(table_syushi(gyou, 3)) * 10000 + Val(table_syushi(gyou, 4)) * 100 + Val(table_syushi(gyou, 5)))
+                mise = CInt(Val(table_syushi(gyou, 8)))
+                kisyu = CInt(Val(table_syushi(gyou, 9)))
+                daibangou = CInt(Val(table_syushi(gyou, 10)))
                 block_change = 1
                 ' A new block starts when the date number or column 8, 9 or 10 differs from the
                 ' last included record. The holds start at zero, so the first record normally gets
                 ' block 2.
-                If nen_hold = tuki AndAlso syusi_hold = syusi AndAlso kiso_hold = kiso AndAlso hi_hold = hiduke Then
+                If hiduke_hold = hiduke_suuti AndAlso mise_hold = mise AndAlso kisyu_hold = kisyu AndAlso daibangou_hold = daibangou Then
                     block_change = 0
                 End If
                 If block_change = 1 Then
-                    If sen = 0 Then
-                        sen = 1
+                    If block_flg = 0 Then
+                        block_flg = 1
                     Else
-                        sen = 0
+                        block_flg = 0
                     End If
                 End If
                 ' Blocks alternate between 1 and 2, so neighbouring groups always differ.
-                If sen = 0 Then
+                If block_flg = 0 Then
                     syushi_block(gyou) = 1
                 Else
                     syushi_block(gyou) = 2
                 End If
-                nen_hold = tuki : syusi_hold = syusi : kiso_hold = kiso : hi_hold = hiduke
+                hiduke_hold = hiduke_suuti : mise_hold = mise : kisyu_hold = kisyu : daibangou_hold = daibangou
 
             End If
         Next
@@ -111,18 +111,18 @@ Partial Public Class syushi_nyuryoku
         sen = hyouji_pointer + line_y - 1
         If sen > 1 AndAlso sen <= syushi_kensu_max Then
             Dim line_hold(100) As String
-            Dim gyou As Integer
+            Dim column As Integer
 
-            For gyou = 1 To 100
-                line_hold(gyou) = table_syushi(sen - 1, gyou)
+            For column = 1 To 100
+                line_hold(column) = table_syushi(sen - 1, column)
             Next
             ' Column 1 is never swapped, so it stays with the slot while columns 2 to 100 trade
             ' places; line_hold(1) is filled but not read.
-            For gyou = 2 To 100
-                table_syushi(sen - 1, gyou) = table_syushi(sen, gyou)
+            For column = 2 To 100
+                table_syushi(sen - 1, column) = table_syushi(sen, column)
             Next
-            For gyou = 2 To 100
-                table_syushi(sen, gyou) = line_hold(gyou)
+            For column = 2 To 100
+                table_syushi(sen, column) = line_hold(column)
             Next
             ' Keeps the cursor on the moved record; at the top edge the view scrolls up one record
             ' instead.
@@ -157,15 +157,15 @@ Partial Public Class syushi_nyuryoku
         sen = hyouji_pointer + line_y - 1
         If sen < syushi_kensu_max Then
             Dim line_hold(100) As String
-            Dim gyou As Integer
-            For gyou = 1 To 100
-                line_hold(gyou) = table_syushi(sen + 1, gyou)
+            Dim column As Integer
+            For column = 1 To 100
+                line_hold(column) = table_syushi(sen + 1, column)
             Next
-            For gyou = 2 To 100
-                table_syushi(sen + 1, gyou) = table_syushi(sen, gyou)
+            For column = 2 To 100
+                table_syushi(sen + 1, column) = table_syushi(sen, column)
             Next
-            For gyou = 2 To 100
-                table_syushi(sen, gyou) = line_hold(gyou)
+            For column = 2 To 100
+                table_syushi(sen, column) = line_hold(column)
             Next
             ' At the bottom edge (row 20) the view scrolls down one record so the moved record
             ' stays selected.
