@@ -63,7 +63,7 @@ Public Class syushi_touroku
 
             ' Row of the table being shown, from the input form's line position and display
             ' pointer.
-            Dim clm As Integer = .line_y + .hyouji_pointer - 1
+            Dim gyou As Integer = .line_y + .hyouji_pointer - 1
             Dim seireki As String
 
             Dim val_ As Double
@@ -73,15 +73,15 @@ Public Class syushi_touroku
             Dim hiduke_youbi As String
             Dim youbi_iti As Integer
 
-            TextBox_bangou.Text = .table_syushi(clm, 1)
+            TextBox_bangou.Text = .table_syushi(gyou, 1)
 
-            val_ = Val(.table_syushi(clm, 3))
+            val_ = Val(.table_syushi(gyou, 3))
             seireki = val_.ToString("0000")
 
-            val_ = Val(.table_syushi(clm, 4))
+            val_ = Val(.table_syushi(gyou, 4))
             str_ = val_.ToString("00")
 
-            val_ = Val(.table_syushi(clm, 5))
+            val_ = Val(.table_syushi(gyou, 5))
             hiduke = val_.ToString("00")
 
             Try
@@ -114,7 +114,7 @@ Public Class syushi_touroku
                 TextBox_hiduke.Text = hiduke_suuti.ToString("0000-00-00 ") & hiduke_youbi
             End If
 
-            val_ = Val(.table_syushi(clm, 7))
+            val_ = Val(.table_syushi(gyou, 7))
             If val_ = 1 Then
                 TextBox_syushikubun.ForeColor = System.Drawing.Color.Blue
             ElseIf val_ = 2 Then
@@ -124,11 +124,11 @@ Public Class syushi_touroku
             End If
             ' Income or expense labels sit at table_control offset 10 onward; machine type labels
             ' use offset 20.
-            TextBox_syushikubun.Text = .table_control(Val(.table_syushi(clm, 7)) + 10)
-            TextBox_mise.Text = .table_mise(Val(.table_syushi(clm, 8)), 2)
+            TextBox_syushikubun.Text = .table_control(Val(.table_syushi(gyou, 7)) + 10)
+            TextBox_mise.Text = .table_mise(Val(.table_syushi(gyou, 8)), 2)
 
-            TextBox_kisyu.Text = .table_kisyu(Val(.table_syushi(clm, 9)), 2)
-            val_ = Val(.table_kisyu(Val(.table_syushi(clm, 9)), 55))
+            TextBox_kisyu.Text = .table_kisyu(Val(.table_syushi(gyou, 9)), 2)
+            val_ = Val(.table_kisyu(Val(.table_syushi(gyou, 9)), 55))
             If val_ = 1 Then
                 TextBox_kisyukubun.ForeColor = System.Drawing.Color.Aqua
             ElseIf val_ = 2 Then
@@ -136,18 +136,18 @@ Public Class syushi_touroku
             Else
                 TextBox_kisyukubun.ForeColor = System.Drawing.SystemColors.WindowText
             End If
-            TextBox_kisyukubun.Text = .table_control(Val(.table_kisyu(Val(.table_syushi(clm, 9)), 55)) + 20)
+            TextBox_kisyukubun.Text = .table_control(Val(.table_kisyu(Val(.table_syushi(gyou, 9)), 55)) + 20)
 
-            TextBox_daibangou.Text = .table_syushi(clm, 10)
-            TextBox_shisyutsu.Text = .table_syushi(clm, 17)
-            TextBox_syunyu.Text = .table_syushi(clm, 18)
-            TextBox_kashidama.Text = .table_syushi(clm, 19)
+            TextBox_daibangou.Text = .table_syushi(gyou, 10)
+            TextBox_shisyutsu.Text = .table_syushi(gyou, 17)
+            TextBox_syunyu.Text = .table_syushi(gyou, 18)
+            TextBox_kashidama.Text = .table_syushi(gyou, 19)
 
             ' The balance is filled only when column 2 is zero; otherwise the box keeps the blank
             ' set by hyouji_clear. Example: payout 15000 minus stake 20000 gives -5000, shown in
             ' red.
-            If Val(.table_syushi(clm, 2)) = 0 Then
-                Dim val_int As Integer = (Val(.table_syushi(clm, 18)) - Val(.table_syushi(clm, 17)))
+            If Val(.table_syushi(gyou, 2)) = 0 Then
+                Dim val_int As Integer = (Val(.table_syushi(gyou, 18)) - Val(.table_syushi(gyou, 17)))
                 If val_int < 0 Then
                     TextBox_syushi.ForeColor = System.Drawing.Color.Red
                 Else
@@ -157,9 +157,9 @@ Public Class syushi_touroku
             End If
 
 
-            TextBox_jikan.Text = .table_syushi(clm, 15)
-            TextBox_fun.Text = .table_syushi(clm, 16)
-            TextBox_bikou.Text = .table_syushi(clm, 31)
+            TextBox_jikan.Text = .table_syushi(gyou, 15)
+            TextBox_fun.Text = .table_syushi(gyou, 16)
+            TextBox_bikou.Text = .table_syushi(gyou, 31)
 
         End With
 
