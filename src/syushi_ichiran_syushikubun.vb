@@ -100,14 +100,13 @@ Public Class syushi_ichiran_syushikubun
     ''' the clicked row.
     ''' </summary>
     Private Sub syushikubun_sentaku()
-        Dim p_form As pachinko.syushi_ichiran = syushi_ichiran
 
         '※選択した区分を親画面へ反映
         If line_y = 1 Then
-            p_form.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
-            p_form.TextBox_syushikubun0.Text = textbox_syushikubun(1).Text
+            syushi_ichiran.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
+            syushi_ichiran.TextBox_syushikubun0.Text = textbox_syushikubun(1).Text
             ' The stored number is the row minus one, so all is 0.
-            p_form.syushikubun_bangou = line_y - 1
+            syushi_ichiran.syushikubun_bangou = line_y - 1
             Me.Close()
         ElseIf syushi_nyuryoku.table_control(line_y + 9) = "" Then
         Else
@@ -118,19 +117,18 @@ Public Class syushi_ichiran_syushikubun
                 ' These are the colours the designer gives rows 2 and 3; Fuchsia and Magenta are the
                 ' same colour.
                 Case = 2
-                    p_form.TextBox_syushikubun0.ForeColor = Color.Blue
+                    syushi_ichiran.TextBox_syushikubun0.ForeColor = Color.Blue
                 Case = 3
-                    p_form.TextBox_syushikubun0.ForeColor = Color.Fuchsia
+                    syushi_ichiran.TextBox_syushikubun0.ForeColor = Color.Fuchsia
                 Case Else
-                    p_form.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
+                    syushi_ichiran.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
             End Select
-            p_form.TextBox_syushikubun0.Text = syushi_nyuryoku.table_control(line_y + 9)
-            p_form.syushikubun_bangou = line_y - 1
+            syushi_ichiran.TextBox_syushikubun0.Text = syushi_nyuryoku.table_control(line_y + 9)
+            syushi_ichiran.syushikubun_bangou = line_y - 1
             Me.Close()
         End If
 
 
-        p_form = Nothing
     End Sub
 
     Private Sub TextBox_syushikubun_keydown(sender As Object, e As KeyEventArgs)

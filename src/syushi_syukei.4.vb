@@ -268,18 +268,17 @@ Partial Public Class syushi_syukei
         VScrollBar_syukei.TabIndex = 4001
 
         Button_syuryou.TabIndex = 5001
-        Dim syushi As syushi_nyuryoku = syushi_nyuryoku
-        start_nen = syushi.syushi_syukei_start_nen
-        start_tsuki = syushi.syushi_syukei_start_tsuki
-        start_hi = syushi.syushi_syukei_start_hi
+        start_nen = syushi_nyuryoku.syushi_syukei_start_nen
+        start_tsuki = syushi_nyuryoku.syushi_syukei_start_tsuki
+        start_hi = syushi_nyuryoku.syushi_syukei_start_hi
         Call start_hiduke_hyouji()
 
-        end_nen = syushi.syushi_syukei_end_nen
-        end_tsuki = syushi.syushi_syukei_end_tsuki
-        end_hi = syushi.syushi_syukei_end_hi
+        end_nen = syushi_nyuryoku.syushi_syukei_end_nen
+        end_tsuki = syushi_nyuryoku.syushi_syukei_end_tsuki
+        end_hi = syushi_nyuryoku.syushi_syukei_end_hi
         Call end_hiduke_hyouji()
 
-        syushikubun_bangou = syushi.syushi_syukei_syushikubun_bangou
+        syushikubun_bangou = syushi_nyuryoku.syushi_syukei_syushikubun_bangou
         ' 0 means no category filter.
         If syushikubun_bangou = 0 Then
             TextBox_syushikubun.ForeColor = System.Drawing.SystemColors.WindowText
@@ -294,19 +293,16 @@ Partial Public Class syushi_syukei
                     TextBox_syushikubun.ForeColor = System.Drawing.SystemColors.WindowText
             End Select
             ' Category names are read at offset 10 in table_control, so category 1 reads entry 11.
-            TextBox_syushikubun.Text = syushi.table_control(syushikubun_bangou + 10)
+            TextBox_syushikubun.Text = syushi_nyuryoku.table_control(syushikubun_bangou + 10)
         End If
-        kashidama_pointer = syushi.syushi_syukei_kashidama_pointer
+        kashidama_pointer = syushi_nyuryoku.syushi_syukei_kashidama_pointer
         ' 0 means no ball-price filter.
         If kashidama_pointer = 0 Then
             TextBox_kashidama.Text = "全件"
         Else
-            TextBox_kashidama.Text = syushi.table_kashidama(kashidama_pointer)
+            TextBox_kashidama.Text = syushi_nyuryoku.table_kashidama(kashidama_pointer)
         End If
-        CheckBox_genkinkansan.Checked = syushi.syushi_syukei_genkinkansan
-        ' Only the local reference is released. The input form itself is still used by the
-        ' totalling code.
-        syushi = Nothing
+        CheckBox_genkinkansan.Checked = syushi_nyuryoku.syushi_syukei_genkinkansan
         Call line_color()
 
         syukei_no = 0

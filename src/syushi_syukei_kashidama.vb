@@ -126,9 +126,6 @@ Public Class syushi_syukei_kashidama
     '''----------------------------------------------------------------------</summary>
     Private Sub kashidama_sentaku()
 
-        ' This refers to the default instance of syushi_syukei, the same one whose position was
-        ' read at load.
-        Dim myForm As syushi_syukei = syushi_syukei
         Dim kashidama_bangou As Integer
 
         ' Same row-to-index rule as kashidama_hyouji, so the chosen rate is the one the focused
@@ -137,22 +134,21 @@ Public Class syushi_syukei_kashidama
 
         If kashidama_bangou = 0 Then
             ' Entry 0 is the fixed "全件" entry and has no table_kashidama value.
-            myForm.TextBox_kashidama.Text = "全件"
-            myForm.kashidama_pointer = 0
+            syushi_syukei.TextBox_kashidama.Text = "全件"
+            syushi_syukei.kashidama_pointer = 0
             Me.Close()
         Else
             ' Rows past the last rate are blank and cannot be chosen, so the popup stays open and
             ' nothing is written back.
             If kashidama_bangou > 0 And kashidama_bangou <= syushi_nyuryoku.kashidama_kensu Then
-                myForm.TextBox_kashidama.Text = syushi_nyuryoku.table_kashidama(kashidama_bangou)
+                syushi_syukei.TextBox_kashidama.Text = syushi_nyuryoku.table_kashidama(kashidama_bangou)
                 ' The totals compare table_kashidama(kashidama_pointer) with each record's rate,
                 ' so the index is stored, not the rate itself.
-                myForm.kashidama_pointer = kashidama_bangou
+                syushi_syukei.kashidama_pointer = kashidama_bangou
                 Me.Close()
             End If
         End If
 
-        myForm = Nothing
     End Sub
     Private Sub TextBox_kashidama_keydown(sender As Object, e As KeyEventArgs)
 

@@ -111,40 +111,36 @@ Public Class syushi_syukei_syushikubun
     '''----------------------------------------------------------------------</summary>
     Private Sub syushikubun_sentaku()
 
-        ' This refers to the default instance of syushi_syukei, the same one whose position was
-        ' read at load.
-        Dim myForm As syushi_syukei = syushi_syukei
 
         If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 9) = "" Then Exit Sub
         ' These colours match the ForeColor the designer gives rows 2 and 3.
         Select Case line_y
             Case 2
-                myForm.TextBox_syushikubun.ForeColor = Color.Blue
+                syushi_syukei.TextBox_syushikubun.ForeColor = Color.Blue
             Case 3
-                myForm.TextBox_syushikubun.ForeColor = Color.Fuchsia
+                syushi_syukei.TextBox_syushikubun.ForeColor = Color.Fuchsia
             Case Else
-                myForm.TextBox_syushikubun.ForeColor = SystemColors.WindowText
+                syushi_syukei.TextBox_syushikubun.ForeColor = SystemColors.WindowText
         End Select
 
         If line_y = 1 Then
-            myForm.TextBox_syushikubun.ForeColor = SystemColors.WindowText
+            syushi_syukei.TextBox_syushikubun.ForeColor = SystemColors.WindowText
             ' Row 1 is the fixed "全件" entry and has no table_control value.
-            myForm.TextBox_syushikubun.Text = textbox_syushikubun(1).Text
+            syushi_syukei.TextBox_syushikubun.Text = textbox_syushikubun(1).Text
             ' This is the inverse of the load mapping, so the next opening highlights the same
             ' row.
-            myForm.syushikubun_bangou = line_y - 1
+            syushi_syukei.syushikubun_bangou = line_y - 1
             Me.Close()
         Else
             ' An empty category row cannot be chosen, so the popup stays open and no text or
             ' number is written back.
             If syushi_nyuryoku.table_control(line_y + 9) <> "" Then
-                myForm.TextBox_syushikubun.Text = syushi_nyuryoku.table_control(line_y + 9)
-                myForm.syushikubun_bangou = line_y - 1
+                syushi_syukei.TextBox_syushikubun.Text = syushi_nyuryoku.table_control(line_y + 9)
+                syushi_syukei.syushikubun_bangou = line_y - 1
                 Me.Close()
             End If
         End If
 
-        myForm = Nothing
     End Sub
     Private Sub TextBox_syushikubun_keydown(sender As Object, e As KeyEventArgs)
 
