@@ -150,12 +150,12 @@ Public Class settei
                         ' Column 7 holds the payment kind number, and adding 10 maps it to its
                         ' slot. Kind 1 reads slot 11, which is "現金" after the defaults are
                         ' restored.
-                        buf(i) = buf(i) & Replace(.table_control(Val(.table_syushi(i, 7)) + 10), Chr(34), Chr(34) & Chr(34)) & kugiri
-                        buf(i) = buf(i) & Replace(.table_mise(Val(.table_syushi(i, 8)), 2), Chr(34), Chr(34) & Chr(34)) & kugiri
-                        buf(i) = buf(i) & Replace(.table_kisyu(Val(.table_syushi(i, 9)), 2), Chr(34), Chr(34) & Chr(34)) & kugiri
+                        buf(i) = buf(i) & Replace(.table_control(Val(.table_syushi(i, 7)) + 10), mojihen, mojihen & mojihen) & kugiri
+                        buf(i) = buf(i) & Replace(.table_mise(Val(.table_syushi(i, 8)), 2), mojihen, mojihen & mojihen) & kugiri
+                        buf(i) = buf(i) & Replace(.table_kisyu(Val(.table_syushi(i, 9)), 2), mojihen, mojihen & mojihen) & kugiri
                         ' The machine's kind number is in column 55 of table_kisyu, and adding 20
                         ' maps it to its slot. Kind 2 reads slot 22.
-                        buf(i) = buf(i) & Replace(.table_control(Val(.table_kisyu(Val(.table_syushi(i, 9)), 55)) + 20), Chr(34), Chr(34) & Chr(34)) & kugiri
+                        buf(i) = buf(i) & Replace(.table_control(Val(.table_kisyu(Val(.table_syushi(i, 9)), 55)) + 20), mojihen, mojihen & mojihen) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 10) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 19) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 17) & kugiri
@@ -166,7 +166,7 @@ Public Class settei
                         buf(i) = buf(i) & Str(Val(.table_syushi(i, 18)) - Val(.table_syushi(i, 17))) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 15) & kugiri
                         buf(i) = buf(i) & .table_syushi(i, 16) & kugiri
-                        buf(i) = buf(i) & Replace(.table_syushi(i, 31), Chr(34), Chr(34) & Chr(34)) & mojihen
+                        buf(i) = buf(i) & Replace(.table_syushi(i, 31), mojihen, mojihen & mojihen) & mojihen
                     Next i
                     .csv_write(buf)
 
