@@ -56,15 +56,14 @@ Public Class hibetsu_syukei_syushikubun
     Private Sub syushikubun_sentaku()
         With hibetsu_syukei
             '
-            If line_y = 1 OrElse syushi_nyuryoku.table_control(line_y + 9) <> "" Then
-                Select Case line_y
-                    ' These colours match the designer colours of rows 2 and 3, so the caller's box
-                    ' looks like the chosen row.
-                    Case 2 : .TextBox_syushikubun.ForeColor = Color.Blue
-                    Case 3 : .TextBox_syushikubun.ForeColor = Color.Fuchsia
-                    Case Else : .TextBox_syushikubun.ForeColor = SystemColors.WindowText
-                End Select
-            End If
+            If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 9) = "" Then Exit Sub
+            Select Case line_y
+                ' These colours match the designer colours of rows 2 and 3, so the caller's box
+                ' looks like the chosen row.
+                Case 2 : .TextBox_syushikubun.ForeColor = Color.Blue
+                Case 3 : .TextBox_syushikubun.ForeColor = Color.Fuchsia
+                Case Else : .TextBox_syushikubun.ForeColor = SystemColors.WindowText
+            End Select
             '
             If line_y = 1 Then 'ポケット全件
                 .TextBox_syushikubun.ForeColor = SystemColors.WindowText

@@ -100,6 +100,19 @@ Public Class syushi_ichiran_syushikubun
     ''' the clicked row.
     ''' </summary>
     Private Sub syushikubun_sentaku()
+        If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 9) = "" Then Exit Sub
+
+        '※色を設定
+        Select Case line_y
+            ' These are the colours the designer gives rows 2 and 3; Fuchsia and Magenta are the
+            ' same colour.
+            Case = 2
+                syushi_ichiran.TextBox_syushikubun0.ForeColor = Color.Blue
+            Case = 3
+                syushi_ichiran.TextBox_syushikubun0.ForeColor = Color.Fuchsia
+            Case Else
+                syushi_ichiran.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
+        End Select
 
         '※選択した区分を親画面へ反映
         If line_y = 1 Then
@@ -112,17 +125,6 @@ Public Class syushi_ichiran_syushikubun
         Else
             ' Only a row with a non-empty name is written back. An empty row changes no text or
             ' number, and the picker stays open.
-            '※色を設定
-            Select Case line_y
-                ' These are the colours the designer gives rows 2 and 3; Fuchsia and Magenta are the
-                ' same colour.
-                Case = 2
-                    syushi_ichiran.TextBox_syushikubun0.ForeColor = Color.Blue
-                Case = 3
-                    syushi_ichiran.TextBox_syushikubun0.ForeColor = Color.Fuchsia
-                Case Else
-                    syushi_ichiran.TextBox_syushikubun0.ForeColor = SystemColors.WindowText
-            End Select
             syushi_ichiran.TextBox_syushikubun0.Text = syushi_nyuryoku.table_control(line_y + 9)
             syushi_ichiran.syushikubun_bangou = line_y - 1
             Me.Close()

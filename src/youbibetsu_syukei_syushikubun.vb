@@ -60,16 +60,15 @@ Public Class youbibetsu_syukei_syushikubun
         With youbibetsu_syukei
             ' Boxes 2 and 3 keep the fore colours given to them in the designer, so the summary
             ' text matches the list.
-            If line_y = 1 OrElse syushi_nyuryoku.table_control(line_y + 9) <> "" Then
-                Select Case line_y
-                    Case 2
-                        .TextBox_syushikubun.ForeColor = Color.Blue
-                    Case 3
-                        .TextBox_syushikubun.ForeColor = Color.Fuchsia
-                    Case Else
-                        .TextBox_syushikubun.ForeColor = SystemColors.WindowText
-                End Select
-            End If
+            If line_y > 1 AndAlso syushi_nyuryoku.table_control(line_y + 9) = "" Then Exit Sub
+            Select Case line_y
+                Case 2
+                    .TextBox_syushikubun.ForeColor = Color.Blue
+                Case 3
+                    .TextBox_syushikubun.ForeColor = Color.Fuchsia
+                Case Else
+                    .TextBox_syushikubun.ForeColor = SystemColors.WindowText
+            End Select
 
             ' The "all" choice stores number 0 and always closes the list.
             If line_y = 1 Then
